@@ -205,7 +205,7 @@ SetSwitchSfftyright:
                                 ' Archive paths use forward slashes; they become Windows
                                 ' separators to match the extracted folder layout.
                                 Dim tst2 = tst.Replace("/", "\")
-                                Dim fdsb1 As Bitmap = LoadDDSX(ModCheck & rz & "\" & tst2)
+                                Dim fdsb1 As Bitmap = LoadDDSUI.LoadDDSX(ModCheck & rz & "\" & tst2)
                                 PBI = New PictureBox()
                                 PanelI.Controls.Add(PBI)
                                 With PBI
