@@ -1,0 +1,100 @@
+Imports System.Threading
+Imports FarmingStudio21
+
+''' <summary>
+''' Starts the program once through its own start (My.Application and Form1) on a UI thread of
+''' its own, with Documents ($HOME) in a new folder that holds a My Games folder and a mod folder
+''' made for the tests, and drives it the way a user does.
+''' </summary>
+Public Class App
+    ' Documents and Desktop are $HOME here, so the test command gives the run a new, empty $HOME.
+    Public ReadOnly Home As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
+    Public ReadOnly MyGames As String = Home & "/My Games/FarmingSimulator2019"
+    Public ReadOnly Mods As String = Home & "/mods"
+    Public ReadOnly Install As String = Home & "/game"
+    Public Main As Form1
+
+    Public Sub New()
+        Directory.CreateDirectory(Home & "/Desktop")
+        ' i18n reads Locale beside the program that runs, and in a test run that is the test host.
+        Dim locale = Application.StartupPath & "/Locale"
+        Directory.CreateDirectory(locale)
+        For Each lng In Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory & "/Locale")
+            File.Copy(lng, locale & "/" & Path.GetFileName(lng), True)
+        Next
+        Data.MakeMyGames(MyGames)
+        Data.MakeMods(Mods)
+        Directory.CreateDirectory(Install)
+        File.WriteAllText(Install & "/VERSION", "1.7.1.0")
+        Dim s = Global.FarmingStudio21.My.MySettings.Default
+        s.mods = MyGames : s.modpath = Mods : s.FSXML = Install : s.log = MyGames & "/log.txt"
+        s.exe = "/bin/true" : s.usrname = "Tester" : s.FirstStart = True : s.lang = "German"
+        s.UpdateServer = "http://127.0.0.1:1/" : s.ReportServer = "http://127.0.0.1:1/" : s.FeedbackServer = "http://127.0.0.1:1/"
+        Dim uiThread As New Thread(Sub()
+                                 Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+                                 Global.FarmingStudio21.My.MyApplication.Main(New String() {})
+                             End Sub)
+        uiThread.SetApartmentState(ApartmentState.STA)
+        uiThread.IsBackground = True
+        uiThread.Start()
+        WaitFor(Function()
+                    Main = Application.OpenForms.OfType(Of Form1).FirstOrDefault()
+                    Return Main IsNot Nothing AndAlso Main.IsHandleCreated
+                End Function, 60)
+        ' Form1_Load ends by filling the language list and the folder list.
+        WaitFor(Function() UI(Function() Main.cb_language.Items.Count > 0), 60)
+    End Sub
+
+    ''' <summary>Runs f on the program's UI thread and returns its result.</summary>
+    Public Function UI(Of T)(f As Func(Of T)) As T
+        Return CType(Main.Invoke(f), T)
+    End Function
+
+    Public Sub UI(a As Action)
+        Main.Invoke(a)
+    End Sub
+
+    ''' <summary>Clicks without waiting, for a click that opens a modal dialog.</summary>
+    Public Sub Post(a As Action)
+        Main.BeginInvoke(a)
+    End Sub
+
+    ''' <summary>The program's own instance of a form (Form1's default forms live on its thread).</summary>
+    Public Function Open(Of T As Form)() As T
+        Return UI(Function() Application.OpenForms.OfType(Of T)().FirstOrDefault())
+    End Function
+
+    ''' <summary>
+    ''' Waits for a modal dialog (a message box or a file dialog), answers it with result and
+    ''' returns the texts it showed.
+    ''' </summary>
+    Public Function Answer(result As DialogResult, Optional seconds As Integer = 20) As String
+        Dim dialog As Form = Nothing
+        WaitFor(Function()
+                    dialog = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(f) f.Modal)
+                    Return dialog IsNot Nothing
+                End Function, seconds)
+        Return CStr(dialog.Invoke(Function()
+                                      Dim text = String.Join(" ", Texts(dialog))
+                                      dialog.DialogResult = result
+                                      Return text
+                                  End Function))
+    End Function
+
+    Private Shared Function Texts(c As Control) As IEnumerable(Of String)
+        Return {c.Text}.Concat(c.Controls.Cast(Of Control)().SelectMany(AddressOf Texts))
+    End Function
+
+    Public Shared Sub WaitFor(condition As Func(Of Boolean), Optional seconds As Integer = 20)
+        Dim until = DateTime.Now.AddSeconds(seconds)
+        Do Until condition()
+            If DateTime.Now > until Then Throw New TimeoutException("waited " & seconds & " s in vain")
+            Thread.Sleep(100)
+        Loop
+    End Sub
+End Class
+
+<CollectionDefinition("App")>
+Public Class AppCollection
+    Implements ICollectionFixture(Of App)
+End Class
