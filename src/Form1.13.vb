@@ -387,7 +387,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub Button89_Click(sender As Object, e As EventArgs)
+    Private Sub Button89_Click(sender As Object, e As EventArgs) Handles Button89.Click
         ListView5.Items.Clear()
         ' Subfolders of the music folder are included. The file name is shown, and the full path
         ' goes into the subitem.
@@ -398,7 +398,7 @@ Partial Public Class Form1
         Next
     End Sub
 
-    Private Sub Button87_Click(sender As Object, e As EventArgs)
+    Private Sub Button87_Click(sender As Object, e As EventArgs) Handles Button87.Click
         Try
             OpenFileDialog1.Filter = "Music-File|*.mp3"
             If OpenFileDialog1.ShowDialog = DialogResult.OK Then
@@ -421,15 +421,15 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button90_Click(sender As Object, e As EventArgs)
+    Private Sub Button90_Click(sender As Object, e As EventArgs) Handles Button90.Click
         MetroTabControl2.SelectTab(TabPage10)
     End Sub
 
-    Private Sub Button91_Click(sender As Object, e As EventArgs)
+    Private Sub Button91_Click(sender As Object, e As EventArgs) Handles Button91.Click
         MetroTabControl2.SelectTab(TabPage11)
     End Sub
 
-    Private Sub Button94_Click(sender As Object, e As EventArgs)
+    Private Sub Button94_Click(sender As Object, e As EventArgs) Handles Button94.Click
         AddMusic.Show()
     End Sub
 
@@ -453,10 +453,10 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button85_Click(sender As Object, e As EventArgs)
+    Private Sub Button85_Click(sender As Object, e As EventArgs) Handles Button85.Click
         TabControl1.SelectTab(TabMusik)
     End Sub
-    Private Sub Button92_Click(sender As Object, e As EventArgs)
+    Private Sub Button92_Click(sender As Object, e As EventArgs) Handles Button92.Click
         ListView7.Items.Clear()
         Dim element5 As XDocument = XDocument.Load(My.Settings.mods + "\music\streamingInternetRadios.xml")
         For Each b As XElement In element5.Descendants("streamingInternetRadios")

@@ -81,12 +81,12 @@ Partial Public Class Form1
         End If
 
     End Sub
-    Private Sub ReportGenerateScroll_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub ReportGenerateScroll_Tick(sender As System.Object, e As System.EventArgs) Handles ReportGenerateScroll.Tick
         ' This requires at least one item in the list. On an empty list the index is -1 and the
         ' indexer throws.
         ListView4.Items(ListView4.Items.Count - 1).EnsureVisible()
     End Sub
-    Private Sub Button97_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button97_Click(sender As System.Object, e As System.EventArgs) Handles Button97.Click
         Try
 
             ' gameSettings.xml is read from the folder in My.Settings.mods, the same base path
@@ -107,7 +107,7 @@ Partial Public Class Form1
 
         End Try
     End Sub
-    Private Sub Button98_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button98_Click(sender As System.Object, e As System.EventArgs) Handles Button98.Click
         PictureBox17.Visible = True
         Label69.Text = "Lade Savegames..."
         Sleep(2000)
@@ -349,12 +349,11 @@ Partial Public Class Form1
             MsgBox(ed.Message)
         End Try
     End Sub
-    Private Sub Button84_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button84_Click(sender As System.Object, e As System.EventArgs) Handles Button84.Click
         Try
             ' Sending needs at least 101 characters, because the test is strictly greater than
             ' 100.
             If MetroTextbox65.Text.Length > 100 Then
-                Dim user As String = System.Security.Principal.WindowsIdentity.GetCurrent.User.Value
                 ' Now is turned into text in the current culture. Dots and colons are replaced so
                 ' the text can be part of a file name; for example, "13:45:10" becomes "13_45_10".
                 Nowi = Now()
@@ -389,12 +388,12 @@ Partial Public Class Form1
 
         End Try
     End Sub
-    Private Sub MetroTextbox65_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub MetroTextbox65_TextChanged(sender As System.Object, e As System.EventArgs) Handles MetroTextbox65.TextChanged
         ' The counter shows the limit first and the typed length second. For example, 42
         ' characters give "100/42".
         Label195.Text = "100/" & MetroTextbox65.Text.Length
     End Sub
-    Private Sub Button95_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button95_Click(sender As System.Object, e As System.EventArgs) Handles Button95.Click
         ' Process.Start opens the path with the program Windows associates with it.
         Process.Start(languagePath)
     End Sub

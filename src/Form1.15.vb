@@ -30,7 +30,7 @@ Partial Public Class Form1
     ''' numbered cache folder, then builds one card per mod. Any exception ends the refresh without
     ''' a message.
     ''' </summary>
-    Private Sub Button113_Click(sender As Object, e As EventArgs)
+    Private Sub Button113_Click(sender As Object, e As EventArgs) Handles Button113.Click
         Try
             If Label296.Text = "" Then
                 MsgBox("Es wurde kein Mod Ordner gesetzt. Bitte setze einen Mod Ordner in FolderControl" & vbNewLine & "No mod folder was set. Please set a mod folder in FolderControl")
@@ -495,7 +495,7 @@ LaT_:
         MetroTabControl1.SelectTab(TabPage18)
     End Sub
 
-    Private Sub Button112_Click(sender As Object, e As EventArgs)
+    Private Sub Button112_Click(sender As Object, e As EventArgs) Handles Button112.Click
         MetroTabControl1.SelectTab(TabPage1)
 
     End Sub
@@ -566,6 +566,16 @@ Re:
 
     Private Sub Button101_Click(sender As Object, e As EventArgs) Handles Button101.Click
         SaveGInfo.SGSID = "savegame1"
+        SaveGInfo.Show()
+    End Sub
+
+    Private Sub Button104_Click(sender As Object, e As EventArgs) Handles Button104.Click
+        SaveGInfo.SGSID = "savegame2"
+        SaveGInfo.Show()
+    End Sub
+
+    Private Sub Button107_Click(sender As Object, e As EventArgs) Handles Button107.Click
+        SaveGInfo.SGSID = "savegame3"
         SaveGInfo.Show()
     End Sub
 

@@ -1012,7 +1012,6 @@ Partial Class Form1
         Me.Button98.Text = "SaveControl Öffnen"
         Me.Button98.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.Button98.UseVisualStyleBackColor = False
-        Me.Button98.Visible = False
         '
         'Panel18
         '

@@ -342,8 +342,8 @@ Partial Public Class Form1
             Dim xml As XDocument = XDocument.Load(My.Settings.mods & "\game.xml")
 
             For Each loggingC In xml.Descendants("game")
-                Dim sp2 As XAttribute = loggingC.Element("logging").Element("console").Attribute("enable")
-                ' The attribute text is converted to Boolean, so only "true" or "false" in any
+                Dim sp2 As XElement = loggingC.Element("development").Element("controls")
+                ' The element text is converted to Boolean, so only "true" or "false" in any
                 ' case are accepted. Any other value throws.
                 Me.MetroSwitch10.Checked = sp2.Value
             Next

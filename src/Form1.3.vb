@@ -153,11 +153,9 @@ Partial Public Class Form1
                                 Dim values = path.Attribute("xmlFilename").Value
                                 Dim r = values.Replace("/", "\")
                                 Me.BeginInvoke(Sub()
-                                                   ' Entries are full quoted paths. For example,
-                                                   ' "xml/tractor.xml" becomes
-                                                   ' "<Opath>\xml\tractor.xml" wrapped in double
-                                                   ' quotes.
-                                                   MetroComboBox2.Items.Add("""" & Opath & "\" & r & """")
+                                                   ' Entries are paths relative to Opath, as
+                                                   ' their readers load them.
+                                                   MetroComboBox2.Items.Add(r)
                                                End Sub)
                             Next
                         Next
@@ -166,7 +164,7 @@ Partial Public Class Form1
                         Dim values = path.Attribute("xmlFilename").Value
                         Dim r = values.Replace("/", "\")
                         Me.BeginInvoke(Sub()
-                                           MetroComboBox2.Items.Add("""" & Opath & "\" & r & """")
+                                           MetroComboBox2.Items.Add(r)
                                        End Sub)
                     End If
 

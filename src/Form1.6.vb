@@ -186,7 +186,7 @@ Partial Public Class Form1
     ''' Column 0 holds the file name and the subitem holds the full path. Subfolders of the music
     ''' folder are searched too.
     ''' </summary>
-    Private Sub Button36_Click(sender As Object, e As EventArgs)
+    Private Sub Button36_Click(sender As Object, e As EventArgs) Handles Button36.Click
         ListView5.Items.Clear()
         For Each foundFile As String In My.Computer.FileSystem.GetFiles(
    My.Settings.mods & "\music\", FileIO.SearchOption.SearchAllSubDirectories, "*.mp3")
@@ -200,7 +200,7 @@ Partial Public Class Form1
     ''' own group to the fallback button. The other files still load. The tab is selected first, so
     ''' it opens even if every file fails.
     ''' </summary>
-    Private Sub Button38_Click(sender As Object, e As EventArgs)
+    Private Sub Button38_Click(sender As Object, e As EventArgs) Handles Button38.Click
         MetroTabControl2.SelectTab(TabPage11)
         Try
             Try

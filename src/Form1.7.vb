@@ -101,6 +101,7 @@ Partial Public Class Form1
                 For Each CareerSave As XElement In docCareer.Descendants("settings")
                     Dim savegameName As XElement = CareerSave.Element("savegameName")
                     Me.BeginInvoke(Sub()
+                                       MetroTextbox48.Text = savegameName.Value
                                    End Sub)
                     Me.BeginInvoke(Sub()
                                        MetroComboBox21.Items.Add(savegameName.Value)
@@ -114,6 +115,7 @@ Partial Public Class Form1
                 For Each savegame As XElement In docCareer.Descendants("settings")
                     Dim _playerName As XElement = savegame.Element("playerName")
                     Me.BeginInvoke(Sub()
+                                       MetroTextbox49.Text = _playerName.Value
                                    End Sub)
                 Next
             Catch ex As Exception
@@ -269,6 +271,7 @@ Partial Public Class Form1
                     For Each savegame As XElement In docCareer.Descendants("settings")
                         Dim _difficulty As XElement = savegame.Element("difficulty")
                         Me.BeginInvoke(Sub()
+                                           MetroTextbox53.Text = _difficulty.Value
                                        End Sub)
                     Next
                 Catch ex As Exception
@@ -278,6 +281,7 @@ Partial Public Class Form1
                     For Each savegame As XElement In docCareer.Descendants("settings")
                         Dim _economicDifficulty As XElement = savegame.Element("economicDifficulty")
                         Me.BeginInvoke(Sub()
+                                           MetroTextbox52.Text = _economicDifficulty.Value
                                        End Sub)
                     Next
                 Catch ex As Exception
@@ -287,6 +291,7 @@ Partial Public Class Form1
                     For Each savegame As XElement In docCareer.Descendants("settings")
                         Dim _autoSaveInterval As XElement = savegame.Element("autoSaveInterval")
                         Me.BeginInvoke(Sub()
+                                           MetroTextbox50.Text = _autoSaveInterval.Value
                                        End Sub)
                     Next
                 Catch ex As Exception
@@ -296,6 +301,7 @@ Partial Public Class Form1
                     For Each savegame As XElement In docCareer.Descendants("settings")
                         Dim _dirtInterval As XElement = savegame.Element("dirtInterval")
                         Me.BeginInvoke(Sub()
+                                           MetroTextbox51.Text = _dirtInterval.Value
                                        End Sub)
                     Next
                 Catch ex As Exception
@@ -312,6 +318,7 @@ Partial Public Class Form1
                     For Each inventarSo As XElement In inventar.Descendants("item")
                         Dim _InventarString As XAttribute = inventarSo.Attribute("className")
                         Me.BeginInvoke(Sub()
+                                           If Not MetroComboBox21.Items.Contains(_InventarString.Value) Then MetroComboBox21.Items.Add(_InventarString.Value)
                                        End Sub)
                     Next
                 Next
