@@ -55,15 +55,15 @@ Partial Public Class Form1
                 ' the label reads "2/3" after news2. If News holds any other value, nothing is
                 ' fetched and the label repeats the current ANews.
                 If News = 1 Then
-                    RichTextBox2.Text = (SendLink("https://drarilix.example/FarmingStudio20/news1.vsr"))
+                    RichTextBox2.Text = (SendLink(My.Settings.UpdateServer & "FarmingStudio20/news1.vsr"))
                     News = 2
                     ANews = 1
                 ElseIf News = 2 Then
-                    RichTextBox2.Text = (SendLink("https://drarilix.example/FarmingStudio20/news2.vsr"))
+                    RichTextBox2.Text = (SendLink(My.Settings.UpdateServer & "FarmingStudio20/news2.vsr"))
                     News = 3
                     ANews = 2
                 ElseIf News = 3 Then
-                    RichTextBox2.Text = (SendLink("https://drarilix.example/FarmingStudio20/news3.vsr"))
+                    RichTextBox2.Text = (SendLink(My.Settings.UpdateServer & "FarmingStudio20/news3.vsr"))
                     News = 1
                     ANews = 3
                 End If
@@ -76,7 +76,7 @@ Partial Public Class Form1
 
             ' Spenden =========================
             Try
-                RichTextBox1.Text = SendLink("https://drarilix.example/FarmingStudio20/spenden.vsr")
+                RichTextBox1.Text = SendLink(My.Settings.UpdateServer & "FarmingStudio20/spenden.vsr")
             Catch ov As Exception
                 RichTextBox1.Text = "Fehler beim Abrufen der Daten..."
             End Try
@@ -87,13 +87,13 @@ Partial Public Class Form1
                 ' The reply must equal "1", "2" or "3" exactly, and each ElseIf sends the request
                 ' again, so one status can take up to three requests; any other reply leaves the
                 ' label as it was.
-                If SendLink("https://drarilix.example/FarmingStudio20/serverstate.vsr") = "1" Then
+                If SendLink(My.Settings.UpdateServer & "FarmingStudio20/serverstate.vsr") = "1" Then
                     Label5.BackColor = FromArgb(92, 184, 92)
                     Label5.Text = "Operational"
-                ElseIf SendLink("https://drarilix.example/FarmingStudio20/serverstate.vsr") = "2" Then
+                ElseIf SendLink(My.Settings.UpdateServer & "FarmingStudio20/serverstate.vsr") = "2" Then
                     Label5.BackColor = DarkOrange
                     Label5.Text = "Maintenance"
-                ElseIf SendLink("https://drarilix.example/FarmingStudio20/serverstate.vsr") = "3" Then
+                ElseIf SendLink(My.Settings.UpdateServer & "FarmingStudio20/serverstate.vsr") = "3" Then
                     Label5.BackColor = IndianRed
                     Label5.Text = "Not Operational"
                 End If
@@ -106,13 +106,13 @@ Partial Public Class Form1
 
             '   DownloadState
             Try
-                If SendLink("https://drarilix.example/FarmingStudio20/systemstate.vsr") = "1" Then
+                If SendLink(My.Settings.UpdateServer & "FarmingStudio20/systemstate.vsr") = "1" Then
                     Label6.BackColor = FromArgb(92, 184, 92)
                     Label6.Text = "Operational"
-                ElseIf SendLink("https://drarilix.example/FarmingStudio20/systemstate.vsr") = "2" Then
+                ElseIf SendLink(My.Settings.UpdateServer & "FarmingStudio20/systemstate.vsr") = "2" Then
                     Label6.BackColor = DarkOrange
                     Label6.Text = "Maintenance"
-                ElseIf SendLink("https://drarilix.example/FarmingStudio20/systemstate.vsr") = "3" Then
+                ElseIf SendLink(My.Settings.UpdateServer & "FarmingStudio20/systemstate.vsr") = "3" Then
                     Label6.BackColor = IndianRed
                     Label6.Text = "Not Operational"
                 End If
@@ -123,13 +123,13 @@ Partial Public Class Form1
 
             '   APIState
             Try
-                If SendLink("https://drarilix.example/FarmingStudio20/protokolstate.vsr") = "1" Then
+                If SendLink(My.Settings.UpdateServer & "FarmingStudio20/protokolstate.vsr") = "1" Then
                     Label8.BackColor = FromArgb(92, 184, 92)
                     Label8.Text = "Operational"
-                ElseIf SendLink("https://drarilix.example/FarmingStudio20/protokolstate.vsr") = "2" Then
+                ElseIf SendLink(My.Settings.UpdateServer & "FarmingStudio20/protokolstate.vsr") = "2" Then
                     Label8.BackColor = DarkOrange
                     Label8.Text = "Maintenance"
-                ElseIf SendLink("https://drarilix.example/FarmingStudio20/protokolstate.vsr") = "3" Then
+                ElseIf SendLink(My.Settings.UpdateServer & "FarmingStudio20/protokolstate.vsr") = "3" Then
                     Label8.BackColor = IndianRed
                     Label8.Text = "Not Operational"
                 End If
@@ -162,6 +162,8 @@ Partial Public Class Form1
         Dim data As System.IO.Stream = response.GetResponseStream()
         Dim reader As New IO.StreamReader(data)
         Dim responseFromServer As String = reader.ReadToEnd()
+        ' Mono keeps the connection until the response is closed, and two open ones block the next request.
+        response.Close()
         Return responseFromServer
     End Function
     ''' <summary>
@@ -179,7 +181,7 @@ Partial Public Class Form1
         Try
             ' The address to open comes from the server reply, so it passes through the same
             ' scheme check.
-            OpenWebLink(SendLink("https://drarilix.example/FarmingStudio20/spendenURL.vsr"))
+            OpenWebLink(SendLink(My.Settings.UpdateServer & "FarmingStudio20/spendenURL.vsr"))
         Catch ex As Exception
             MsgBox(ex.Message, vbExclamation)
         End Try

@@ -72,7 +72,7 @@ Partial Public Class Form1
 
                     client.Encoding = System.Text.Encoding.Default
                     client.Headers.Add("Content-Type", "binary/octet-stream")
-                    Dim arrResponse As Byte() = client.UploadFile("https://reports.example/FarmingStudio20/bug/report.php", "POST", My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\FarmingStudio21\sendlang_.txt")
+                    Dim arrResponse As Byte() = client.UploadFile(My.Settings.ReportServer & "FarmingStudio20/bug/report.php", "POST", My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\FarmingStudio21\sendlang_.txt")
                     Dim strResponse As String = System.Text.Encoding.UTF8.GetString(arrResponse, 0, arrResponse.Length)
 
                     ' If the first upload throws, this delete is skipped and sendlang_.txt stays
@@ -84,7 +84,7 @@ Partial Public Class Form1
                     Try
                         client.Encoding = System.Text.Encoding.Default
                         client.Headers.Add("Content-Type", "binary/octet-stream")
-                        Dim arrResponse2 As Byte() = client.UploadFile("https://reports.example/FarmingStudio20/bug/report.php", "POST", SendLang.FileName)
+                        Dim arrResponse2 As Byte() = client.UploadFile(My.Settings.ReportServer & "FarmingStudio20/bug/report.php", "POST", SendLang.FileName)
                         Dim strResponse2 As String = System.Text.Encoding.UTF8.GetString(arrResponse2, 0, arrResponse2.Length)
                     Catch ex As Exception
 

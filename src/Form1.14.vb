@@ -371,7 +371,7 @@ Partial Public Class Form1
 
                 ' UploadFile blocks this handler until the server answers. If it throws, the empty
                 ' Catch skips the delete below and the feedback file stays in Documents.
-                Dim result As Byte() = client.UploadFile("https://feedback.example/FarmingStudio20/bug/report.php", "POST", My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\FarmingStudio21\" & "feedback_" & Nowi & ".txt")
+                Dim result As Byte() = client.UploadFile(My.Settings.FeedbackServer & "FarmingStudio20/bug/report.php", "POST", My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\FarmingStudio21\" & "feedback_" & Nowi & ".txt")
 
                 Dim responseAsString = System.Text.Encoding.UTF8.GetString(result, 0, result.Length)
 

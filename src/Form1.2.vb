@@ -59,9 +59,9 @@ Partial Public Class Form1
     Sub CheckUpdate()
         Try
             If NetworkInterface.GetIsNetworkAvailable() = True Then
-                Dim MyData As String = SendLink("https://drarilix.example/FarmingStudio21/V_Version.vsr")
-                Dim MyData1 As String = SendLink("https://drarilix.example/FarmingStudio21/Version.vsr")
-                Dim MyData2 As String = SendLink("https://drarilix.example/FarmingStudio21/GameVersion.vsr")
+                Dim MyData As String = SendLink(My.Settings.UpdateServer & "FarmingStudio21/V_Version.vsr")
+                Dim MyData1 As String = SendLink(My.Settings.UpdateServer & "FarmingStudio21/Version.vsr")
+                Dim MyData2 As String = SendLink(My.Settings.UpdateServer & "FarmingStudio21/GameVersion.vsr")
                 If My.Settings.UCheck = True Then
                     ' The tool counts as current only when CVersion equals the text of Version.vsr
                     ' exactly. UpdateFound and the Label188 notice are set only in the update

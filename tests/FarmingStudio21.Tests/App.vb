@@ -7,11 +7,18 @@ Imports FarmingStudio21
 ''' made for the tests, and drives it the way a user does.
 ''' </summary>
 Public Class App
+    Implements IDisposable
     ' Documents and Desktop are $HOME here, so the test command gives the run a new, empty $HOME.
     Public ReadOnly Home As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
     Public ReadOnly MyGames As String = Home & "/My Games/FarmingSimulator2019"
     Public ReadOnly Mods As String = Home & "/mods"
     Public ReadOnly Install As String = Home & "/game"
+    ' The stand-in server's folder: the .vsr texts, uploads/ and the dedicated server's mods/.
+    Public ReadOnly ServerFolder As String = Home & "/server"
+    Public ReadOnly ServerUrl As String = "http://127.0.0.1:18480/"
+    Private Server As Process
+    ' The tests' build folder, which holds the program and the stand-ins.
+    Public Shared ReadOnly Bin As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c) & "/"
     Public Main As Form1
 
     Public Sub New()
@@ -19,17 +26,27 @@ Public Class App
         ' i18n reads Locale beside the program that runs, and in a test run that is the test host.
         Dim locale = Application.StartupPath & "/Locale"
         Directory.CreateDirectory(locale)
-        For Each lng In Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory & "/Locale")
+        For Each lng In Directory.GetFiles(Bin & "Locale")
             File.Copy(lng, locale & "/" & Path.GetFileName(lng), True)
         Next
         Data.MakeMyGames(MyGames)
         Data.MakeMods(Mods)
+        Data.MakeServer(ServerFolder)
+        ' The stand-in server runs as its own program, as the start script runs it.
+        Server = Process.Start(New ProcessStartInfo("mono", """" & Bin & "Server.exe"" """ & ServerFolder & """ 18480") With {.UseShellExecute = False})
+        WaitFor(Function()
+                    Try
+                        Return New Net.WebClient().DownloadString(ServerUrl & "FarmingStudio21/Version.vsr") = "18"
+                    Catch ex As Exception
+                        Return False
+                    End Try
+                End Function)
         Directory.CreateDirectory(Install)
         File.WriteAllText(Install & "/VERSION", "1.7.1.0")
         Dim s = Global.FarmingStudio21.My.MySettings.Default
         s.mods = MyGames : s.modpath = Mods : s.FSXML = Install : s.log = MyGames & "/log.txt"
         s.exe = "/bin/true" : s.usrname = "Tester" : s.FirstStart = True : s.lang = "German"
-        s.UpdateServer = "http://127.0.0.1:1/" : s.ReportServer = "http://127.0.0.1:1/" : s.FeedbackServer = "http://127.0.0.1:1/"
+        s.UpdateServer = ServerUrl : s.ReportServer = ServerUrl : s.FeedbackServer = ServerUrl
         Dim uiThread As New Thread(Sub()
                                  Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
                                  Global.FarmingStudio21.My.MyApplication.Main(New String() {})
@@ -42,7 +59,15 @@ Public Class App
                     Return Main IsNot Nothing AndAlso Main.IsHandleCreated
                 End Function, 60)
         ' Form1_Load ends by filling the language list and the folder list.
-        WaitFor(Function() UI(Function() Main.cb_language.Items.Count > 0), 60)
+        Try
+            WaitFor(Function() UI(Function() Main.cb_language.Items.Count > 0), 60)
+        Catch ex As TimeoutException
+            Throw New TimeoutException(String.Join(",", Application.OpenForms.Cast(Of Form).Select(Function(f) f.Name)) & " " & Main.IsHandleCreated)
+        End Try
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Server.Kill()
     End Sub
 
     ''' <summary>Runs f on the program's UI thread and returns its result.</summary>

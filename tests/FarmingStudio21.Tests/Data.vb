@@ -17,7 +17,23 @@ Public Module Data
         Directory.CreateDirectory(dir)
         File.WriteAllText(dir & "/careerSavegame.xml", "<?xml version=""1.0"" encoding=""utf-8""?><careerSavegame><settings><savegameName>" & name & "</savegameName><playerName>Bauer</playerName><mapTitle>Ravenport</mapTitle><saveDate>2026-12-01</saveDate><difficulty>2</difficulty><economicDifficulty>3</economicDifficulty><autoSaveInterval>15</autoSaveInterval><dirtInterval>2</dirtInterval><stopAndGoBraking>true</stopAndGoBraking><fruitDestruction>false</fruitDestruction><weedsEnabled>true</weedsEnabled></settings><statistics><money>120000</money><playTime>95.5</playTime></statistics></careerSavegame>")
         File.WriteAllText(dir & "/farms.xml", "<?xml version=""1.0"" encoding=""utf-8""?><farms><farm farmId=""1"" name=""" & name & """ color=""1"" loan=""0"" loanAnnualInterestRate=""0.04"" money=""120000""><finances><stats day=""3""><newVehiclesCost>100</newVehiclesCost><soldVehicles>0</soldVehicles><newAnimalsCost>0</newAnimalsCost><soldAnimals>0</soldAnimals><constructionCost>50</constructionCost><soldBuildings>0</soldBuildings><fieldPurchase>0</fieldPurchase><loanInterest>0</loanInterest></stats></finances></farm></farms>")
-        File.WriteAllText(dir & "/items.xml", "<?xml version=""1.0"" encoding=""utf-8""?><items><item className=""SiloExtension"" id=""1""><storage><node fillType=""WHEAT"" fillLevel=""100""/></storage></item><item className=""SiloExtension"" id=""2""><storage><node fillType=""BARLEY"" fillLevel=""50""/></storage></item><item className=""AnimalHusbandry"" id=""3""/></items>")
+        File.WriteAllText(dir & "/items.xml", "<?xml version=""1.0"" encoding=""utf-8""?><items><item className=""SiloPlaceable"" id=""1"" filename=""silo.xml""><storage><node fillType=""WHEAT"" fillLevel=""100""/></storage></item><item className=""SiloPlaceable"" id=""2"" filename=""silo.xml""><storage><node fillType=""BARLEY"" fillLevel=""50""/></storage></item><item className=""Vehicle"" id=""3"" filename=""tractor.xml""/></items>")
+    End Sub
+
+    Public Sub MakeServer(dir As String)
+        Directory.CreateDirectory(dir & "/FarmingStudio21")
+        Directory.CreateDirectory(dir & "/FarmingStudio20")
+        File.WriteAllText(dir & "/FarmingStudio21/V_Version.vsr", "1.1.8.5 BETA")
+        File.WriteAllText(dir & "/FarmingStudio21/Version.vsr", "18")
+        File.WriteAllText(dir & "/FarmingStudio21/GameVersion.vsr", "1.7.1.0")
+        For i = 1 To 3
+            File.WriteAllText(dir & "/FarmingStudio20/news" & i & ".vsr", "Neuigkeit " & i)
+        Next
+        File.WriteAllText(dir & "/FarmingStudio20/spenden.vsr", "Danke an alle Spender")
+        File.WriteAllText(dir & "/FarmingStudio20/serverstate.vsr", "1")
+        File.WriteAllText(dir & "/FarmingStudio20/systemstate.vsr", "2")
+        File.WriteAllText(dir & "/FarmingStudio20/protokolstate.vsr", "3")
+        Directory.CreateDirectory(dir & "/mods")
     End Sub
 
     Public Sub MakeMods(dir As String)
