@@ -2,7 +2,7 @@ Public Class AddFolder
     Public SelectModFolder As String
 
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
-        Me.Close()
+        Me.Hide()
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
@@ -26,7 +26,7 @@ Public Class AddFolder
             item.SubItems.Add(MetroTextbox6.Text)
             Form1.SaveListViewItems(Form1.ListView2, Form1.Modpath + "\Mod_path.fs")
             Form1.ReloadFolder()
-            Me.Close()
+            Me.Hide()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

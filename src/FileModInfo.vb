@@ -6,14 +6,18 @@ Public Class FileModInfo
     Public SelectSavePathFIle As String
 
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
-        Me.Close()
+        Me.Hide()
     End Sub
 
     ''' <summary>
     ''' A mod card hands in FileNamePath and FileNameX; from the list page nothing is handed in and
     ''' the mod selected in ListView3 (file name in column 1, path in column 2) is shown.
     ''' </summary>
-    Private Sub FileModInfo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FileModInfo_VisibleChanged(sender As Object, e As EventArgs) Handles MyBase.VisibleChanged
+        If Not Visible Then
+            FileNamePath = Nothing
+            Return
+        End If
         Try
             If String.IsNullOrEmpty(FileNamePath) Then
                 FileNameX = Form1.ListView3.SelectedItems(0).SubItems(1).Text
@@ -40,7 +44,7 @@ Public Class FileModInfo
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         If MessageBox.Show(FileNameX, Button3.Text, MessageBoxButtons.YesNo) = DialogResult.Yes Then
             File.Delete(FileNamePath)
-            Me.Close()
+            Me.Hide()
         End If
     End Sub
 End Class

@@ -11,14 +11,15 @@ Public Class FolderInfo
     Public DirFilesCount As String
 
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
-        Me.Close()
+        Me.Hide()
     End Sub
 
     ''' <summary>
     ''' Form1 sets ModFolderDetail, CreationData, FolderType and FolderName from the selected row
     ''' before Show.
     ''' </summary>
-    Private Sub FolderInfo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FolderInfo_VisibleChanged(sender As Object, e As EventArgs) Handles MyBase.VisibleChanged
+        If Not Visible Then Return
         Try
             Dim files() As String = Directory.GetFiles(Form1.ModFolderDetail, "*", SearchOption.AllDirectories)
             Dim size As ULong = 0
@@ -37,7 +38,6 @@ Public Class FolderInfo
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         SaveFileDialog1.Title = SelSavePointBackup
-        SaveFileDialog1.FileName = Form1.FolderName & ".zip"
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
             Using zip As ZipFile = New ZipFile()
                 zip.AddDirectory(Form1.ModFolderDetail)
@@ -87,7 +87,7 @@ Public Class FolderInfo
         If MessageBox.Show(Form1.ModFolderDetail, Button2.Text, MessageBoxButtons.YesNo) = DialogResult.Yes Then
             Directory.Delete(Form1.ModFolderDetail, True)
             MsgBox(DirDelete)
-            Me.Close()
+            Me.Hide()
         End If
     End Sub
 End Class

@@ -4,14 +4,15 @@ Public Class SaveGInfo
     Public SGSID As String
 
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
-        Me.Close()
+        Me.Hide()
     End Sub
 
     ''' <summary>
     ''' Shows the figures of savegame SGSID (savegame1 ...) as careerSavegame.xml and farms.xml
     ''' hold them; a value the files lack stays empty.
     ''' </summary>
-    Private Sub SaveGInfo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub SaveGInfo_VisibleChanged(sender As Object, e As EventArgs) Handles MyBase.VisibleChanged
+        If Not Visible Then Return
         Try
             Dim career As XDocument = XDocument.Load(My.Settings.mods & "\" & SGSID & "\careerSavegame.xml")
             Dim farms As XDocument = XDocument.Load(My.Settings.mods & "\" & SGSID & "\farms.xml")

@@ -15,7 +15,8 @@ Public Class App
     Public ReadOnly Install As String = Home & "/game"
     ' The stand-in server's folder: the .vsr texts, uploads/ and the dedicated server's mods/.
     Public ReadOnly ServerFolder As String = Home & "/server"
-    Public ReadOnly ServerUrl As String = "http://127.0.0.1:18480/"
+    Public ReadOnly ServerPort As Integer = FreePort()
+    Public ReadOnly ServerUrl As String = "http://127.0.0.1:" & ServerPort & "/"
     Private Server As Process
     ' The tests' build folder, which holds the program and the stand-ins.
     Public Shared ReadOnly Bin As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c) & "/"
@@ -33,7 +34,7 @@ Public Class App
         Data.MakeMods(Mods)
         Data.MakeServer(ServerFolder)
         ' The stand-in server runs as its own program, as the start script runs it.
-        Server = Process.Start(New ProcessStartInfo("mono", """" & Bin & "Server.exe"" """ & ServerFolder & """ 18480") With {.UseShellExecute = False})
+        Server = Process.Start(New ProcessStartInfo("mono", """" & Bin & "Server.exe"" """ & ServerFolder & """ " & ServerPort) With {.UseShellExecute = False})
         WaitFor(Function()
                     Try
                         Return New Net.WebClient().DownloadString(ServerUrl & "FarmingStudio21/Version.vsr") = "18"
@@ -67,8 +68,15 @@ Public Class App
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Server.Kill()
+        If Not Server.HasExited Then Server.Kill()
     End Sub
+
+    Private Shared Function FreePort() As Integer
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        FreePort = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+    End Function
 
     ''' <summary>Runs f on the program's UI thread and returns its result.</summary>
     Public Function UI(Of T)(f As Func(Of T)) As T
@@ -79,6 +87,14 @@ Public Class App
         Main.Invoke(a)
     End Sub
 
+    ''' <summary>Goes to the home page and clicks one of its openers, as a user does.</summary>
+    Public Sub FromHome(opener As Func(Of Form1, Button))
+        UI(Sub()
+               Main.MetroTabControl1.SelectTab(Main.TabPage1)
+               opener(Main).PerformClick()
+           End Sub)
+    End Sub
+
     ''' <summary>Clicks without waiting, for a click that opens a modal dialog.</summary>
     Public Sub Post(a As Action)
         Main.BeginInvoke(a)
@@ -86,7 +102,12 @@ Public Class App
 
     ''' <summary>The program's own instance of a form (Form1's default forms live on its thread).</summary>
     Public Function Open(Of T As Form)() As T
-        Return UI(Function() Application.OpenForms.OfType(Of T)().FirstOrDefault())
+        Dim form As T = Nothing
+        WaitFor(Function()
+                    form = UI(Function() Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible))
+                    Return form IsNot Nothing
+                End Function)
+        Return form
     End Function
 
     ''' <summary>
@@ -101,13 +122,26 @@ Public Class App
                 End Function, seconds)
         Return CStr(dialog.Invoke(Function()
                                       Dim text = String.Join(" ", Texts(dialog))
-                                      dialog.DialogResult = result
+                                      ' A file dialog takes its file name only through its own button.
+                                      Dim accept = Buttons(dialog).FirstOrDefault(Function(b) b.Text = "Save" OrElse b.Text = "Open")
+                                      If result = DialogResult.OK AndAlso accept IsNot Nothing Then
+                                          accept.PerformClick()
+                                      Else
+                                          dialog.DialogResult = result
+                                      End If
                                       Return text
                                   End Function))
     End Function
 
+    Private Shared Function Buttons(c As Control) As IEnumerable(Of Button)
+        Return c.Controls.OfType(Of Button)().Concat(c.Controls.Cast(Of Control)().SelectMany(AddressOf Buttons))
+    End Function
+
     Private Shared Function Texts(c As Control) As IEnumerable(Of String)
-        Return {c.Text}.Concat(c.Controls.Cast(Of Control)().SelectMany(AddressOf Texts))
+        ' A message box draws its message itself; Mono keeps it in msgbox_text.
+        Dim message = c.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim own = If(message Is Nothing, {c.Text}, {c.Text, CStr(message.GetValue(c))})
+        Return own.Concat(c.Controls.Cast(Of Control)().SelectMany(AddressOf Texts))
     End Function
 
     Public Shared Sub WaitFor(condition As Func(Of Boolean), Optional seconds As Integer = 20)
