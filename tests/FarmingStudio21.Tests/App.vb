@@ -95,6 +95,11 @@ Public Class App
            End Sub)
     End Sub
 
+    ''' <summary>The notice MetroAlert1 puts up on the main window, or "" when none is up.</summary>
+    Public Function Alert() As String
+        Return UI(Function() String.Join("", Main.Controls.Find("MetroAlertBox", False).Select(Function(c) c.Text)))
+    End Function
+
     ''' <summary>Clicks without waiting, for a click that opens a modal dialog.</summary>
     Public Sub Post(a As Action)
         Main.BeginInvoke(a)
