@@ -125,7 +125,7 @@ Public Class App
                     dialog = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(f) f.Modal)
                     Return dialog IsNot Nothing
                 End Function, seconds)
-        Return CStr(dialog.Invoke(Function()
+        Answer = CStr(dialog.Invoke(Function()
                                       Dim text = String.Join(" ", Texts(dialog))
                                       ' A file dialog takes its file name only through its own button.
                                       Dim accept = Buttons(dialog).FirstOrDefault(Function(b) b.Text = "Save" OrElse b.Text = "Open")
@@ -136,6 +136,7 @@ Public Class App
                                       End If
                                       Return text
                                   End Function))
+        WaitFor(Function() Not Application.OpenForms.Cast(Of Form).Contains(dialog))
     End Function
 
     Private Shared Function Buttons(c As Control) As IEnumerable(Of Button)
