@@ -24,6 +24,8 @@ Public Class App
 
     Public Sub New()
         Directory.CreateDirectory(Home & "/Desktop")
+        ' The program's own folders, as the setup wizard leaves them.
+        Directory.CreateDirectory(Home & "/FarmingStudio21/ModFolder")
         ' i18n reads Locale beside the program that runs, and in a test run that is the test host.
         Dim locale = Application.StartupPath & "/Locale"
         Directory.CreateDirectory(locale)

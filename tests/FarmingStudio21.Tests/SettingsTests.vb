@@ -1,0 +1,106 @@
+Imports FarmingStudio21
+
+''' <summary>The settings page: paths, saving, the language list and the translation upload.</summary>
+<Collection("App")>
+Public Class SettingsTests
+    Private ReadOnly App As App
+    Private ReadOnly Settings As Global.FarmingStudio21.My.MySettings = Global.FarmingStudio21.My.MySettings.Default
+
+    Public Sub New(app As App)
+        Me.App = app
+    End Sub
+
+    <Fact>
+    Public Sub TheFourPathButtonsSetTheirSettings()
+        Dim other = App.Home & "/other"
+        Directory.CreateDirectory(other)
+        File.WriteAllText(other & "/game.exe", "")
+        File.WriteAllText(other & "/other.txt", "")
+        Try
+            App.FromHome(Function(f) f.Button6)
+            For Each button In {App.Main.Button68, App.Main.Button65}
+                App.UI(Sub() App.Main.ModDialog.SelectedPath = other)
+                App.Post(Sub() button.PerformClick())
+                App.Answer(DialogResult.OK)
+            Next
+            For Each pick In {("game.exe", App.Main.Button60), ("other.txt", App.Main.Button69)}
+                App.UI(Sub() App.Main.OpenFileDialog2.FileName = other & "/" & pick.Item1)
+                App.Post(Sub() pick.Item2.PerformClick())
+                App.Answer(DialogResult.OK)
+            Next
+            App.WaitFor(Function() Settings.log.EndsWith("other.txt"))
+            Assert.Equal({other, other, other & "/game.exe", other & "/other.txt"}, {Settings.mods, Settings.FSXML, Settings.exe, Settings.log})
+            Assert.Equal(other, App.UI(Function() App.Main.MetroTextbox32.Text))
+        Finally
+            Settings.mods = App.MyGames : Settings.FSXML = App.Install : Settings.exe = "/bin/true" : Settings.log = App.MyGames & "/log.txt"
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SwitchingToEnglishAndSavingShowsEnglishEverywhere()
+        App.FromHome(Function(f) f.Button6)
+        Try
+            App.UI(Sub()
+                       App.Main.MetroTextbox54.Text = "Anna"
+                       App.Main.MetroTextbox24.Text = "30"
+                       App.Main.MetroSwitch1.Checked = False
+                       App.Main.cb_language.SelectedItem = "English"
+                       App.Main.Button61.PerformClick()
+                   End Sub)
+            Assert.Equal({"English", "Anna", "30"}, {Settings.lang, Settings.usrname, Settings.ASPEED})
+            Assert.False(Settings.LSUCheck)
+            Assert.Equal("Settings saved", App.Alert())
+            Assert.Equal("Open ModStudio", App.UI(Function() App.Main.Button19.Text))
+            Dim info = App.UI(Function() Global.FarmingStudio21.My.MyProject.Forms.FolderInfo)
+            Assert.Equal("Create backup", App.UI(Function() info.Button3.Text))
+            Dim names = App.UI(Function() New Global.FarmingStudio21.i18n().GetLanguages())
+            Assert.Equal({"English", "German"}, names.OrderBy(Function(n) n))
+        Finally
+            App.UI(Sub()
+                       App.Main.MetroSwitch1.Checked = True
+                       App.Main.cb_language.SelectedItem = "German"
+                       App.Main.Button61.PerformClick()
+                   End Sub)
+        End Try
+        Assert.Equal("ModStudio Öffnen", App.UI(Function() App.Main.Button19.Text))
+    End Sub
+
+    <Fact>
+    Public Sub AKeyMissingFromTheFileIsAppendedToIt()
+        Dim locale = Application.StartupPath & "/Locale/"
+        Dim lines = File.ReadAllText(locale & "German.lng").Split(ChrW(13)).Where(Function(l) Not l.StartsWith("SS_News_lbl=")).ToArray()
+        File.WriteAllText(locale & "Test.lng", String.Join(vbCr, lines))
+        Try
+            App.UI(Sub()
+                       App.Main.cb_language.Items.Add("Test")
+                       App.Main.cb_language.SelectedItem = "Test"
+                   End Sub)
+            Assert.Equal("Text not translated", App.UI(Function() App.Main.Label18.Text))
+            Assert.EndsWith(vbCrLf & "SS_News_lbl=Text not translated ", File.ReadAllText(locale & "Test.lng"))
+        Finally
+            App.UI(Sub()
+                       App.Main.cb_language.SelectedItem = "German"
+                       App.Main.cb_language.Items.Remove("Test")
+                   End Sub)
+            File.Delete(locale & "Test.lng")
+        End Try
+        Assert.Equal("Neuigkeiten", App.UI(Function() App.Main.Label18.Text))
+    End Sub
+
+    <Fact>
+    Public Sub AnOwnTranslationIsUploadedWithItsReport()
+        Dim own = Application.StartupPath & "/Locale/Bairisch.lng"
+        File.WriteAllText(own, "SS_News_lbl=Neiigkeitn")
+        Try
+            App.FromHome(Function(f) f.Button6)
+            App.UI(Sub() App.Main.SendLang.FileName = own)
+            App.Post(Sub() App.Main.Button81.PerformClick())
+            App.Answer(DialogResult.OK)
+            App.WaitFor(Function() File.Exists(App.ServerFolder & "/uploads/Bairisch.lng"))
+            Assert.Contains("Tester", File.ReadAllText(App.ServerFolder & "/uploads/sendlang_.txt"))
+            Assert.Equal("SS_News_lbl=Neiigkeitn", File.ReadAllText(App.ServerFolder & "/uploads/Bairisch.lng"))
+        Finally
+            File.Delete(own)
+        End Try
+    End Sub
+End Class
