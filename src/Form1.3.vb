@@ -177,6 +177,7 @@ Partial Public Class Form1
                             ' its earlier value.
                             VersS = version.Value
                             Me.BeginInvoke(Sub()
+                                               MetroTextbox2.Text = version.Value
                                            End Sub)
                         Next
                     Catch ex As Exception
@@ -186,6 +187,7 @@ Partial Public Class Form1
                             Dim author As XElement = xe.Element("author")
                             AutorS = author.Value
                             Me.BeginInvoke(Sub()
+                                               MetroTextbox3.Text = author.Value
                                            End Sub)
                         Next
                     Catch ex As Exception
@@ -204,6 +206,7 @@ Partial Public Class Form1
                                 Else
                                     NameS = Name.Value
                                     Me.BeginInvoke(Sub()
+                                                       MetroTextbox6.Text = Name.Value
                                                    End Sub)
                                 End If
                             Next
@@ -219,6 +222,7 @@ Partial Public Class Form1
                                 Else
                                     NameS = Name.Value
                                     Me.BeginInvoke(Sub()
+                                                       MetroTextbox1.Text = Name.Value
                                                    End Sub)
                                 End If
                             Next
@@ -234,6 +238,7 @@ Partial Public Class Form1
                                 Else
                                     NameS = Name.Value
                                     Me.BeginInvoke(Sub()
+                                                       MetroTextbox4.Text = Name.Value
                                                    End Sub)
                                 End If
                             Next

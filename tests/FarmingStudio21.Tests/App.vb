@@ -121,7 +121,7 @@ Public Class App
     ''' Waits for a modal dialog (a message box or a file dialog), answers it with result and
     ''' returns the texts it showed.
     ''' </summary>
-    Public Function Answer(result As DialogResult, Optional seconds As Integer = 20) As String
+    Public Function Answer(result As DialogResult, Optional seconds As Integer = 20, Optional fileName As String = Nothing) As String
         Dim dialog As Form = Nothing
         WaitFor(Function()
                     dialog = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(f) f.Modal)
@@ -132,6 +132,7 @@ Public Class App
                                       ' A file dialog takes its file name only through its own button.
                                       Dim accept = Buttons(dialog).FirstOrDefault(Function(b) b.Text = "Save" OrElse b.Text = "Open")
                                       If result = DialogResult.OK AndAlso accept IsNot Nothing Then
+                                          If fileName IsNot Nothing Then Boxes(dialog).First(Function(b) b.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
                                           accept.PerformClick()
                                       Else
                                           dialog.DialogResult = result
@@ -143,6 +144,10 @@ Public Class App
 
     Private Shared Function Buttons(c As Control) As IEnumerable(Of Button)
         Return c.Controls.OfType(Of Button)().Concat(c.Controls.Cast(Of Control)().SelectMany(AddressOf Buttons))
+    End Function
+
+    Private Shared Function Boxes(c As Control) As IEnumerable(Of ComboBox)
+        Return c.Controls.OfType(Of ComboBox)().Concat(c.Controls.Cast(Of Control)().SelectMany(AddressOf Boxes))
     End Function
 
     Private Shared Function Texts(c As Control) As IEnumerable(Of String)
