@@ -124,11 +124,12 @@ Public Class App
     Public Function Answer(result As DialogResult, Optional seconds As Integer = 20, Optional fileName As String = Nothing) As String
         Dim dialog As Form = Nothing
         WaitFor(Function()
-                    dialog = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(f) f.Modal)
+                    dialog = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso f.Visible)
                     Return dialog IsNot Nothing
                 End Function, seconds)
+        Threading.Thread.Sleep(300)
         Answer = CStr(dialog.Invoke(Function()
-                                      Dim text = String.Join(" ", Texts(dialog))
+                                      Dim text = dialog.GetType().Name & " " & String.Join(" ", Texts(dialog))
                                       ' A file dialog takes its file name only through its own button.
                                       Dim accept = Buttons(dialog).FirstOrDefault(Function(b) b.Text = "Save" OrElse b.Text = "Open")
                                       If result = DialogResult.OK AndAlso accept IsNot Nothing Then

@@ -112,4 +112,22 @@ Public Class FolderControlTests
         Assert.Contains("gelöscht", App.Answer(DialogResult.OK))
         Assert.False(Directory.Exists(folder))
     End Sub
+
+    <Fact>
+    Public Sub SyncModsDownloadsTheModTheFolderLacks()
+        Dim folder = App.Home & "/sync"
+        Directory.CreateDirectory(folder)
+        Data.MakeMod(folder & "/FS19_Local.zip", "Lokal", "1.0", "L")
+        Data.MakeMod(App.ServerFolder & "/mods/FS19_Local.zip", "Lokal", "1.0", "L")
+        Data.MakeMod(App.ServerFolder & "/mods/FS19_Server.zip", "Server", "1.0", "S")
+        App.UI(Sub()
+                   App.Main.ListView2.Items.Clear()
+                   Dim row = App.Main.ListView2.Items.Add("Server")
+                   row.SubItems.AddRange({folder, App.ServerUrl, "admin", "geheim", "1234"})
+                   App.Main.ListView2.FocusedItem = row
+                   App.Main.SyncMods()
+               End Sub)
+        App.WaitFor(Function() File.Exists(folder & "/FS19_Server.zip") AndAlso App.UI(Function() App.Main.ListBox3.Items.Count) = 0, 30)
+        Assert.Equal(New FileInfo(App.ServerFolder & "/mods/FS19_Server.zip").Length, New FileInfo(folder & "/FS19_Server.zip").Length)
+    End Sub
 End Class

@@ -1,0 +1,54 @@
+Imports System.Threading
+Imports FarmingStudio21
+
+''' <summary>
+''' The first-run wizard restarts the program when it is finished, so its test runs the program in
+''' a process of its own, started from this module: on the first run it fills in the wizard as a
+''' new user does; after the restart it writes what the main window shows to the file named by its
+''' argument and closes the window.
+''' </summary>
+Public Module Wizard
+    <STAThread>
+    Public Sub Main(args() As String)
+        Dim driver As New Thread(Sub() Drive(args(0), args(1), args(2), args(3))) With {.IsBackground = True}
+        driver.Start()
+        Global.FarmingStudio21.My.MyApplication.Main(New String() {})
+    End Sub
+
+    Private Function Find(Of T As Form)() As T
+        Dim form As T = Nothing
+        App.WaitFor(Function()
+                        form = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                        Return form IsNot Nothing
+                    End Function, 60)
+        Return form
+    End Function
+
+    Private Sub Drive(result As String, myGames As String, install As String, mods As String)
+        Dim main = Find(Of Form1)()
+        App.WaitFor(Function() CBool(main.Invoke(Function() main.cb_language.Items.Count > 0)), 60)
+        If Not Global.FarmingStudio21.My.MySettings.Default.FirstStart Then
+            Dim setup = Find(Of InstallFS)()
+            setup.Invoke(Sub()
+                             setup.Button25.PerformClick()
+                             setup.MetroTextbox1.Text = "Neuer Bauer"
+                             setup.Button1.PerformClick()
+                             setup.MetroTextbox2.Text = myGames
+                             setup.MetroTextbox3.Text = install
+                             setup.Button2.PerformClick()
+                             setup.MetroTextbox4.Text = mods
+                             setup.Button5.PerformClick()
+                             setup.Button4.PerformClick()
+                             setup.Button9.PerformClick()
+                         End Sub)
+        Else
+            ' Form1_Load ends with LoadFS21, which fills the home page's folder list.
+            App.WaitFor(Function() CBool(main.Invoke(Function() main.MetroComboBox1.Items.Count > 0)), 60)
+            main.Invoke(Sub()
+                            File.WriteAllLines(result, {String.Join("|", main.MetroComboBox1.Items.Cast(Of Object)), main.MetroTextbox32.Text, main.MetroTextbox55.Text,
+                                                        main.MetroTextbox56.Text, main.MetroTextbox57.Text, main.MetroTextbox54.Text, CStr(main.Opacity)})
+                            main.Button11.PerformClick()
+                        End Sub)
+        End If
+    End Sub
+End Module

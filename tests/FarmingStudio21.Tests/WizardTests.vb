@@ -1,0 +1,43 @@
+Imports FarmingStudio21
+
+''' <summary>The first-run setup (InstallFS).</summary>
+<Collection("App")>
+Public Class WizardTests
+    Private ReadOnly App As App
+
+    Public Sub New(app As App)
+        Me.App = app
+    End Sub
+
+    <Fact>
+    Public Sub ANewUserGoesThroughTheWizardToTheMainWindowWithItsProfile()
+        Dim home = App.Home & "/newuser"
+        Dim myGames = home & "/My Games/FarmingSimulator2019", install = home & "/game", mods = home & "/mods"
+        Data.MakeMyGames(myGames)
+        Directory.CreateDirectory(install)
+        Directory.CreateDirectory(mods)
+        Dim result = home & "/result.txt"
+        Dim start As New ProcessStartInfo("mono", String.Join(" ", {App.Bin & "FarmingStudio21.Tests.exe", result, myGames, install, mods}.Select(Function(a) """" & a & """"))) With {.UseShellExecute = False}
+        start.EnvironmentVariables("HOME") = home
+        Process.Start(start)
+        App.WaitFor(Function() File.Exists(result), 120)
+        Threading.Thread.Sleep(500)
+        Assert.Equal({"Standard Mods", myGames, install, "steam://rungameid/787860", myGames & "\log.txt", "Neuer Bauer"}, File.ReadAllLines(result).Take(6))
+        Assert.True(File.Exists(home & "/FarmingStudio21/ModFolder/Mod_path.fs"))
+    End Sub
+
+    <Fact>
+    Public Sub AnEmptyFieldStopsAtItsPage()
+        Dim setup = App.UI(Function() Global.FarmingStudio21.My.MyProject.Forms.InstallFS)
+        App.UI(Sub()
+                   setup.Show()
+                   setup.Button25.PerformClick()
+                   setup.MetroTextbox1.Text = ""
+               End Sub)
+        Assert.Same(App.UI(Function() setup.TabPage2), App.UI(Function() setup.MetroTabControl1.SelectedTab))
+        App.Post(Sub() setup.Button1.PerformClick())
+        Assert.Contains("Bitte fülle alle Felder aus.", App.Answer(DialogResult.OK))
+        Assert.Same(App.UI(Function() setup.TabPage2), App.UI(Function() setup.MetroTabControl1.SelectedTab))
+        App.UI(Sub() setup.Hide())
+    End Sub
+End Class
