@@ -61,9 +61,9 @@ Public Class App
                     Main = Application.OpenForms.OfType(Of Form1).FirstOrDefault()
                     Return Main IsNot Nothing AndAlso Main.IsHandleCreated
                 End Function, 60)
-        ' Form1_Load ends by filling the language list and the folder list.
+        ' Form1_Load ends with the language list and LoadFS21, which hides the loading picture.
         Try
-            WaitFor(Function() UI(Function() Main.cb_language.Items.Count > 0), 60)
+            WaitFor(Function() UI(Function() Main.cb_language.Items.Count > 0 AndAlso Not Main.PictureBox17.Visible), 60)
         Catch ex As TimeoutException
             Throw New TimeoutException(String.Join(",", Application.OpenForms.Cast(Of Form).Select(Function(f) f.Name)) & " " & Main.IsHandleCreated)
         End Try

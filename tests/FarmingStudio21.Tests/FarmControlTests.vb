@@ -44,9 +44,8 @@ Public Class FarmControlTests
                    App.Main.Button89.PerformClick()
                End Sub)
         Assert.Equal({"erstes.mp3"}, App.UI(Function() App.Main.ListView5.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray()))
-        App.UI(Sub() App.Main.OpenFileDialog1.FileName = chosen)
         App.Post(Sub() App.Main.Button87.PerformClick())
-        App.Answer(DialogResult.OK)
+        App.Answer(DialogResult.OK, fileName:=chosen)
         App.WaitFor(Function() App.UI(Function() App.Main.ListView5.Items.Count) = 2)
         Assert.True(File.Exists(App.MyGames & "/music/zweites.mp3"))
     End Sub

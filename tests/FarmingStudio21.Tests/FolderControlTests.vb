@@ -66,9 +66,8 @@ Public Class FolderControlTests
         Dim form = OpenFolderInfo(folder)
         Assert.Equal({"Meine Mods", folder, "2,00 KB", "2 Dateien"}, App.UI(Function() {form.Label1.Text, form.Label4.Text, form.Label6.Text, form.Label8.Text}))
         Dim backup = App.Home & "/info/backup.zip"
-        App.UI(Sub() form.SaveFileDialog1.FileName = backup)
         App.Post(Sub() form.Button3.PerformClick())
-        App.Answer(DialogResult.OK)
+        App.Answer(DialogResult.OK, fileName:=backup)
         App.WaitFor(Function() File.Exists(backup))
         Using zip = ZipFile.Read(backup)
             Assert.Equal({"a.zip", "sub/", "sub/b.zip"}, zip.EntryFileNames.OrderBy(Function(n) n).ToArray())
@@ -120,14 +119,18 @@ Public Class FolderControlTests
         Data.MakeMod(folder & "/FS19_Local.zip", "Lokal", "1.0", "L")
         Data.MakeMod(App.ServerFolder & "/mods/FS19_Local.zip", "Lokal", "1.0", "L")
         Data.MakeMod(App.ServerFolder & "/mods/FS19_Server.zip", "Server", "1.0", "S")
+        App.FromHome(Function(f) f.Button97)
         App.UI(Sub()
                    App.Main.ListView2.Items.Clear()
                    Dim row = App.Main.ListView2.Items.Add("Server")
                    row.SubItems.AddRange({folder, App.ServerUrl, "admin", "geheim", "1234"})
-                   App.Main.ListView2.FocusedItem = row
-                   App.Main.SyncMods()
+                   row.Selected = True
+                   row.Focused = True
                End Sub)
+        Assert.NotNull(App.UI(Function() App.Main.ListView2.FocusedItem))
+        App.UI(Sub() App.Main.SyncMods())
         App.WaitFor(Function() File.Exists(folder & "/FS19_Server.zip") AndAlso App.UI(Function() App.Main.ListBox3.Items.Count) = 0, 30)
+        Assert.Empty(App.UI(Function() Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).Select(Function(f) f.Text).ToArray()))
         Assert.Equal(New FileInfo(App.ServerFolder & "/mods/FS19_Server.zip").Length, New FileInfo(folder & "/FS19_Server.zip").Length)
     End Sub
 End Class

@@ -53,8 +53,8 @@ Public Class HomeTests
                    App.Main.ListView2.Items.Add("Profil").SubItems.AddRange({App.Mods, "", "", "", ""})
                    App.Main.ReloadFolder()
                    App.Main.MetroComboBox1.SelectedIndex = 0
-                   App.Main.Button7.PerformClick()
                End Sub)
+        App.FromHome(Function(f) f.Button7)
         App.WaitFor(Function() File.Exists(record))
         Assert.Contains("directory=""" & App.Mods & """", File.ReadAllText(App.MyGames & "/gameSettings.xml"))
         Assert.Contains("active=""True""", File.ReadAllText(App.MyGames & "/gameSettings.xml"))

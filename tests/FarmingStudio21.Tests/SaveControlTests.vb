@@ -11,6 +11,7 @@ Public Class SaveControlTests
 
     <Fact>
     Public Sub SaveControlOpensFromHomeWithTheSummaries()
+        App.UI(Sub() App.Main.MetroTabControl1.SelectTab(App.Main.TabPage1))
         Assert.True(App.UI(Function() App.Main.Button98.Visible))
         App.FromHome(Function(f) f.Button98)
         Assert.Same(App.UI(Function() App.Main.TabPage17), App.UI(Function() App.Main.MetroTabControl1.SelectedTab))

@@ -24,9 +24,8 @@ Public Class SettingsTests
                 App.Answer(DialogResult.OK)
             Next
             For Each pick In {("game.exe", App.Main.Button60), ("other.txt", App.Main.Button69)}
-                App.UI(Sub() App.Main.OpenFileDialog2.FileName = other & "/" & pick.Item1)
                 App.Post(Sub() pick.Item2.PerformClick())
-                App.Answer(DialogResult.OK)
+                App.Answer(DialogResult.OK, fileName:=other & "/" & pick.Item1)
             Next
             App.WaitFor(Function() Settings.log.EndsWith("other.txt"))
             Assert.Equal({other, other, other & "/game.exe", other & "/other.txt"}, {Settings.mods, Settings.FSXML, Settings.exe, Settings.log})
@@ -93,9 +92,8 @@ Public Class SettingsTests
         File.WriteAllText(own, "SS_News_lbl=Neiigkeitn")
         Try
             App.FromHome(Function(f) f.Button6)
-            App.UI(Sub() App.Main.SendLang.FileName = own)
             App.Post(Sub() App.Main.Button81.PerformClick())
-            App.Answer(DialogResult.OK)
+            App.Answer(DialogResult.OK, fileName:=own)
             App.WaitFor(Function() File.Exists(App.ServerFolder & "/uploads/Bairisch.lng"))
             Assert.Contains("Tester", File.ReadAllText(App.ServerFolder & "/uploads/sendlang_.txt"))
             Assert.Equal("SS_News_lbl=Neiigkeitn", File.ReadAllText(App.ServerFolder & "/uploads/Bairisch.lng"))

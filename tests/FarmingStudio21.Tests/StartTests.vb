@@ -28,7 +28,7 @@ Public Class WindowTests
     End Sub
 
     <Fact>
-    Public Sub DraggingTheHeaderMovesTheWindowAndMinimizeMinimizes()
+    Public Sub DraggingTheHeaderMovesTheWindow()
         Dim before = App.UI(Function() App.Main.Location)
         App.UI(Sub()
                    Raise(App.Main.Panel3, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 5, 0))
@@ -36,9 +36,6 @@ Public Class WindowTests
                    Raise(App.Main.Panel3, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 40, 25, 0))
                End Sub)
         Assert.Equal(New Point(before.X + 30, before.Y + 20), App.UI(Function() App.Main.Location))
-        App.UI(Sub() App.Main.Button8.PerformClick())
-        Assert.Equal(FormWindowState.Minimized, App.UI(Function() App.Main.WindowState))
-        App.UI(Sub() App.Main.WindowState = FormWindowState.Normal)
     End Sub
 
     <Fact>

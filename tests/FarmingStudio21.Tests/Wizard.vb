@@ -26,7 +26,8 @@ Public Module Wizard
 
     Private Sub Drive(result As String, myGames As String, install As String, mods As String)
         Dim main = Find(Of Form1)()
-        App.WaitFor(Function() CBool(main.Invoke(Function() main.cb_language.Items.Count > 0)), 60)
+        ' Form1_Load ends with the language list and LoadFS21, which hides the loading picture.
+        App.WaitFor(Function() CBool(main.Invoke(Function() main.cb_language.Items.Count > 0 AndAlso Not main.PictureBox17.Visible)), 60)
         If Not Global.FarmingStudio21.My.MySettings.Default.FirstStart Then
             Dim setup = Find(Of InstallFS)()
             setup.Invoke(Sub()
@@ -42,8 +43,6 @@ Public Module Wizard
                              setup.Button9.PerformClick()
                          End Sub)
         Else
-            ' Form1_Load ends with LoadFS21, which fills the home page's folder list.
-            App.WaitFor(Function() CBool(main.Invoke(Function() main.MetroComboBox1.Items.Count > 0)), 60)
             main.Invoke(Sub()
                             File.WriteAllLines(result, {String.Join("|", main.MetroComboBox1.Items.Cast(Of Object)), main.MetroTextbox32.Text, main.MetroTextbox55.Text,
                                                         main.MetroTextbox56.Text, main.MetroTextbox57.Text, main.MetroTextbox54.Text, CStr(main.Opacity)})
