@@ -104,6 +104,8 @@ Public Class InstallFS
             Next
             Form1.SaveListViewItems(Form1.ListView2, Form1.Modpath + "\Mod_path.fs")
             Application.Restart()
+            ' Under Mono the old process keeps running after Restart.
+            End
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

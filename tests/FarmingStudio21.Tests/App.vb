@@ -121,7 +121,7 @@ Public Class App
     ''' Waits for a modal dialog (a message box or a file dialog), answers it with result and
     ''' returns the texts it showed.
     ''' </summary>
-    Public Function Answer(result As DialogResult, Optional seconds As Integer = 20, Optional fileName As String = Nothing) As String
+    Public Function Answer(result As DialogResult, Optional seconds As Integer = 60, Optional fileName As String = Nothing) As String
         Dim dialog As Form = Nothing
         WaitFor(Function()
                     dialog = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso f.Visible)

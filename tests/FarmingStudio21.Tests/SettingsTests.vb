@@ -18,16 +18,15 @@ Public Class SettingsTests
         File.WriteAllText(other & "/other.txt", "")
         Try
             App.FromHome(Function(f) f.Button6)
-            For Each button In {App.Main.Button68, App.Main.Button65}
+            ' Each pick waits for its setting, since the next click reuses the same dialog.
+            Dim picks = {(App.Main.Button68, "", Function() Settings.mods), (App.Main.Button65, "", Function() Settings.FSXML),
+                         (App.Main.Button60, "/game.exe", Function() Settings.exe), (App.Main.Button69, "/other.txt", Function() Settings.log)}
+            For Each pick In picks
                 App.UI(Sub() App.Main.ModDialog.SelectedPath = other)
-                App.Post(Sub() button.PerformClick())
-                App.Answer(DialogResult.OK)
+                App.Post(Sub() pick.Item1.PerformClick())
+                App.Answer(DialogResult.OK, fileName:=If(pick.Item2 = "", Nothing, other & pick.Item2))
+                App.WaitFor(Function() pick.Item3() = other & pick.Item2)
             Next
-            For Each pick In {("game.exe", App.Main.Button60), ("other.txt", App.Main.Button69)}
-                App.Post(Sub() pick.Item2.PerformClick())
-                App.Answer(DialogResult.OK, fileName:=other & "/" & pick.Item1)
-            Next
-            App.WaitFor(Function() Settings.log.EndsWith("other.txt"))
             Assert.Equal({other, other, other & "/game.exe", other & "/other.txt"}, {Settings.mods, Settings.FSXML, Settings.exe, Settings.log})
             Assert.Equal(other, App.UI(Function() App.Main.MetroTextbox32.Text))
         Finally

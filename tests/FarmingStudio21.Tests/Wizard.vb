@@ -24,30 +24,44 @@ Public Module Wizard
         Return form
     End Function
 
+    ''' <summary>Runs f on the program's UI thread through a window that has its handle (hiding
+    ''' the main window for the setup makes Mono create its handle anew).</summary>
+    Private Function OnUI(Of T)(f As Func(Of T)) As T
+        Return CType(Application.OpenForms.Cast(Of Form)().First(Function(w) w.IsHandleCreated).Invoke(f), T)
+    End Function
+
     Private Sub Drive(result As String, myGames As String, install As String, mods As String)
         Dim main = Find(Of Form1)()
         ' Form1_Load ends with the language list and LoadFS21, which hides the loading picture.
-        App.WaitFor(Function() CBool(main.Invoke(Function() main.cb_language.Items.Count > 0 AndAlso Not main.PictureBox17.Visible)), 60)
+        App.WaitFor(Function()
+                        Try
+                            Return OnUI(Function() main.cb_language.Items.Count > 0 AndAlso Not main.PictureBox17.Visible)
+                        Catch ex As InvalidOperationException
+                            Return False
+                        End Try
+                    End Function, 60)
         If Not Global.FarmingStudio21.My.MySettings.Default.FirstStart Then
             Dim setup = Find(Of InstallFS)()
-            setup.Invoke(Sub()
-                             setup.Button25.PerformClick()
-                             setup.MetroTextbox1.Text = "Neuer Bauer"
-                             setup.Button1.PerformClick()
-                             setup.MetroTextbox2.Text = myGames
-                             setup.MetroTextbox3.Text = install
-                             setup.Button2.PerformClick()
-                             setup.MetroTextbox4.Text = mods
-                             setup.Button5.PerformClick()
-                             setup.Button4.PerformClick()
-                             setup.Button9.PerformClick()
-                         End Sub)
+            OnUI(Function()
+                     setup.Button25.PerformClick()
+                     setup.MetroTextbox1.Text = "Neuer Bauer"
+                     setup.Button1.PerformClick()
+                     setup.MetroTextbox2.Text = myGames
+                     setup.MetroTextbox3.Text = install
+                     setup.Button2.PerformClick()
+                     setup.MetroTextbox4.Text = mods
+                     setup.Button5.PerformClick()
+                     setup.Button4.PerformClick()
+                     setup.Button9.PerformClick()
+                     Return True
+                 End Function)
         Else
-            main.Invoke(Sub()
-                            File.WriteAllLines(result, {String.Join("|", main.MetroComboBox1.Items.Cast(Of Object)), main.MetroTextbox32.Text, main.MetroTextbox55.Text,
-                                                        main.MetroTextbox56.Text, main.MetroTextbox57.Text, main.MetroTextbox54.Text, CStr(main.Opacity)})
-                            main.Button11.PerformClick()
-                        End Sub)
+            OnUI(Function()
+                     File.WriteAllLines(result, {String.Join("|", main.MetroComboBox1.Items.Cast(Of Object)), main.MetroTextbox32.Text, main.MetroTextbox55.Text,
+                                                 main.MetroTextbox56.Text, main.MetroTextbox57.Text, main.MetroTextbox54.Text, CStr(main.Opacity)})
+                     main.Button11.PerformClick()
+                     Return True
+                 End Function)
         End If
     End Sub
 End Module
