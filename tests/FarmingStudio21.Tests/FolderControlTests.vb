@@ -93,7 +93,7 @@ Public Class FolderControlTests
         Dim target = App.Home & "/move/to\Mods"
         Assert.True(File.Exists(App.Home & "/move/to/Mods/x.zip"))
         Assert.False(Directory.Exists(folder))
-        App.WaitFor(Function() SavedProfiles().Single()(1) = target)
+        App.WaitFor(Function() File.Exists(App.Home & "/FarmingStudio21/ModFolder/Mod_path.fs") AndAlso SavedProfiles().Single()(1) = target)
         App.UI(Sub() form.Button11.PerformClick())
     End Sub
 
