@@ -26,13 +26,16 @@ Partial Public Class Form1
             ModType = 0
 
             'COE Items2
-            MetroComboBox3.Items.Clear()
-            MetroComboBox3.Items.Add(Metro3Item_Wheel)
-            MetroComboBox3.Items.Add(Metro3ItemLiquid)
-            MetroComboBox3.Items.Add(Metro3ItemEngine)
-            MetroComboBox3.Items.Add(Metro3ItemFillValue)
-            MetroComboBox3.Items.Add(Metro3ItemMass)
-            MetroComboBox3.Items.Add(Metro3ItemDesign)
+            ' On the UI thread: Mono's list throws when this thread changes it while the window draws it.
+            Me.BeginInvoke(Sub()
+                               MetroComboBox3.Items.Clear()
+                               MetroComboBox3.Items.Add(Metro3Item_Wheel)
+                               MetroComboBox3.Items.Add(Metro3ItemLiquid)
+                               MetroComboBox3.Items.Add(Metro3ItemEngine)
+                               MetroComboBox3.Items.Add(Metro3ItemFillValue)
+                               MetroComboBox3.Items.Add(Metro3ItemMass)
+                               MetroComboBox3.Items.Add(Metro3ItemDesign)
+                           End Sub)
             'Check if Mod Load but First Time load a Mod or end other Task
             If Directory.Exists(Opath) Then
                 Try
