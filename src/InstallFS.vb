@@ -13,16 +13,15 @@ Public Class InstallFS
     ''' <summary>
     ''' Going on needs every field of the page; an empty one shows IFNeedInfos and stays.
     ''' </summary>
-    Private Function GoNext(page As TabPage, ParamArray fields() As Control) As Boolean
+    Private Sub GoNext(page As TabPage, ParamArray fields() As Control)
         For Each field As Control In fields
             If field.Text = "" Then
                 MsgBox(IFNeedInfos)
-                Return False
+                Return
             End If
         Next
         MetroTabControl1.SelectTab(page)
-        Return True
-    End Function
+    End Sub
 
     Private Sub SelectPath(description As String, box As Control)
         FolderBrowserDialog1.Description = description
