@@ -319,7 +319,8 @@ Partial Public Class Form1
                 Try
                     ' A mod with no store items restarts the application instead of opening the
                     ' editor tab.
-                    If MetroComboBox2.Items.Count > 0 Then
+                    ' Counted on the UI thread, after the Adds queued above have run.
+                    If CInt(Me.Invoke(Function() MetroComboBox2.Items.Count)) > 0 Then
                         Me.BeginInvoke(Sub()
                                            MetroComboBox2.SelectedIndex = 0
                                        End Sub)
