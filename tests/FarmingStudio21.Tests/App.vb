@@ -119,9 +119,9 @@ Public Class App
 
     ''' <summary>
     ''' Waits for a modal dialog (a message box or a file dialog), answers it with result and
-    ''' returns the texts it showed.
+    ''' returns the texts it showed; seen gets them before the answer, which may end the process.
     ''' </summary>
-    Public Function Answer(result As DialogResult, Optional seconds As Integer = 60, Optional fileName As String = Nothing) As String
+    Public Shared Function Answer(result As DialogResult, Optional seconds As Integer = 60, Optional fileName As String = Nothing, Optional seen As Action(Of String) = Nothing) As String
         Dim dialog As Form = Nothing
         WaitFor(Function()
                     dialog = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso f.Visible)
@@ -130,6 +130,7 @@ Public Class App
         Threading.Thread.Sleep(300)
         Answer = CStr(dialog.Invoke(Function()
                                       Dim text = dialog.GetType().Name & " " & String.Join(" ", Texts(dialog))
+                                      If seen IsNot Nothing Then seen(text)
                                       ' A file dialog takes its file name only through its own button.
                                       Dim accept = Buttons(dialog).FirstOrDefault(Function(b) b.Text = "Save" OrElse b.Text = "Open")
                                       If result = DialogResult.OK AndAlso accept IsNot Nothing Then

@@ -3,9 +3,12 @@ Imports FarmingStudio21
 
 ''' <summary>
 ''' The first-run wizard restarts the program when it is finished, so its test runs the program in
-''' a process of its own, started from this module: on the first run it fills in the wizard as a
-''' new user does; after the restart it writes what the main window shows to the file named by its
-''' argument and closes the window.
+''' a process of its own, started from this module (a restart starts it again, with the same
+''' arguments): on the first run it fills in the wizard as a new user does; after that restart it
+''' writes what the main window shows to the file named by its argument and opens a map mod in
+''' Mod Studio, whose message it adds before the program restarts; then it starts the setup again
+''' from the settings page ("Einrichtungsassistent Starten"), and when the setup is back it adds
+''' "InstallFS" and ends.
 ''' </summary>
 Public Module Wizard
     <STAThread>
@@ -55,13 +58,26 @@ Public Module Wizard
                      setup.Button9.PerformClick()
                      Return True
                  End Function)
-        Else
+        ElseIf Not File.Exists(result) Then
             OnUI(Function()
                      File.WriteAllLines(result, {String.Join("|", main.MetroComboBox1.Items.Cast(Of Object)), main.MetroTextbox32.Text, main.MetroTextbox55.Text,
                                                  main.MetroTextbox56.Text, main.MetroTextbox57.Text, main.MetroTextbox54.Text, CStr(main.Opacity)})
-                     main.Button11.PerformClick()
+                     main.Button19.PerformClick()
+                     main.ListView1.Items(0).Selected = True
                      Return True
                  End Function)
+            App.Answer(DialogResult.OK, seen:=Sub(text) File.AppendAllLines(result, {text}))
+        ElseIf Not Global.FarmingStudio21.My.MySettings.Default.PreviewFirstStart Then
+            OnUI(Function()
+                     main.Button6.PerformClick()
+                     main.Button13.PerformClick()
+                     Return True
+                 End Function)
+        Else
+            Find(Of InstallFS)()
+            File.AppendAllLines(result, {"InstallFS"})
+            ' The main window is hidden behind the setup, so no user closes it here.
+            Environment.Exit(0)
         End If
     End Sub
 End Module

@@ -10,19 +10,24 @@ Public Class WizardTests
     End Sub
 
     <Fact>
-    Public Sub ANewUserGoesThroughTheWizardToTheMainWindowWithItsProfile()
+    Public Sub ANewUserGoesThroughTheWizardToTheMainWindowWithItsProfileAndTheSetupComesBack()
         Dim home = App.Home & "/newuser"
         Dim myGames = home & "/My Games/FarmingSimulator2019", install = home & "/game", mods = home & "/mods"
         Data.MakeMyGames(myGames)
         Directory.CreateDirectory(install)
         Directory.CreateDirectory(mods)
+        Using map As New Ionic.Zip.ZipFile()
+            map.AddEntry("modDesc.xml", "<modDesc descVersion=""43""><maps><map id=""Hof""><title><en>Hofkarte</en></title></map></maps></modDesc>")
+            map.Save(mods & "/FS19_Hofkarte.zip")
+        End Using
         Dim result = home & "/result.txt"
         Dim start As New ProcessStartInfo("mono", String.Join(" ", {App.Bin & "FarmingStudio21.Tests.exe", result, myGames, install, mods}.Select(Function(a) """" & a & """"))) With {.UseShellExecute = False}
         start.EnvironmentVariables("HOME") = home
         Process.Start(start)
-        App.WaitFor(Function() File.Exists(result), 120)
-        Threading.Thread.Sleep(500)
-        Assert.Equal({"Standard Mods", myGames, install, "steam://rungameid/787860", myGames & "\log.txt", "Neuer Bauer"}, File.ReadAllLines(result).Take(6))
+        App.WaitFor(Function() File.Exists(result) AndAlso File.ReadAllLines(result).Last() = "InstallFS", 240)
+        Dim shown = File.ReadAllLines(result)
+        Assert.Equal({"Standard Mods", myGames, install, "steam://rungameid/787860", myGames & "\log.txt", "Neuer Bauer"}, shown.Take(6))
+        Assert.Contains("Diese Funktion wird noch nicht Unterstützt...", shown(7))
         Assert.True(File.Exists(home & "/FarmingStudio21/ModFolder/Mod_path.fs"))
     End Sub
 
