@@ -59,6 +59,17 @@ Public Class ModTests
     End Sub
 
     <Fact>
+    Public Sub AModChosenInTheFileDialogLoadsIntoTheEditor()
+        Dim other = App.Home & "/FS19_Combine.zip"
+        Data.MakeMod(other, "Mähdrescher", "3.0.0.0", "Otto")
+        App.FromHome(Function(f) f.Button19)
+        App.Post(Sub() App.Main.Button18.PerformClick())
+        App.Answer(DialogResult.OK, fileName:=other)
+        App.WaitFor(Function() App.UI(Function() App.Main.MetroTabControl1.SelectedTab Is App.Main.TabPage4 AndAlso App.Main.MetroTextbox3.Text = "Otto"), 40)
+        Assert.Equal("[ FS19_Combine.zip ]", App.UI(Function() App.Main.Label80.Text))
+    End Sub
+
+    <Fact>
     Public Sub AnFS17ModIsRefused()
         Dim old = App.Mods & "/FS17_Old.zip"
         Data.MakeMod(old, "Alt", "1.0", "X")
