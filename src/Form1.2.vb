@@ -113,6 +113,10 @@ Partial Public Class Form1
     ''' The outer Try only catches errors outside those blocks.
     ''' </summary>
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Under Mono, ShowInTaskbar = False below recreates the handle and raises Load again.
+        Static loaded As Boolean
+        If loaded Then Exit Sub
+        loaded = True
         Try
             ' The form still loads while hidden at opacity 0 and out of the taskbar, so every step
             ' below still runs behind InstallFS.

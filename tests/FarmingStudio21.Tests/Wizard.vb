@@ -7,8 +7,9 @@ Imports FarmingStudio21
 ''' arguments): on the first run it fills in the wizard as a new user does; after that restart it
 ''' writes what the main window shows to the file named by its argument and opens a map mod in
 ''' Mod Studio, whose message it adds before the program restarts; then it starts the setup again
-''' from the settings page ("Einrichtungsassistent Starten"), and when the setup is back it adds
-''' "InstallFS" and ends.
+''' from the settings page ("Einrichtungsassistent Starten"); when the setup is back it adds
+''' "InstallFS" and goes through it with another mod folder, and after that restart it adds "done"
+''' and ends.
 ''' </summary>
 Public Module Wizard
     <STAThread>
@@ -43,21 +44,12 @@ Public Module Wizard
                             Return False
                         End Try
                     End Function, 60)
-        If Not Global.FarmingStudio21.My.MySettings.Default.FirstStart Then
-            Dim setup = Find(Of InstallFS)()
-            OnUI(Function()
-                     setup.Button25.PerformClick()
-                     setup.MetroTextbox1.Text = "Neuer Bauer"
-                     setup.Button1.PerformClick()
-                     setup.MetroTextbox2.Text = myGames
-                     setup.MetroTextbox3.Text = install
-                     setup.Button2.PerformClick()
-                     setup.MetroTextbox4.Text = mods
-                     setup.Button5.PerformClick()
-                     setup.Button4.PerformClick()
-                     setup.Button9.PerformClick()
-                     Return True
-                 End Function)
+        Dim settings = Global.FarmingStudio21.My.MySettings.Default
+        If settings.PreviewFirstStart Then
+            File.AppendAllLines(result, {"InstallFS"})
+            Setup(myGames, install, mods & "2")
+        ElseIf Not settings.FirstStart Then
+            Setup(myGames, install, mods)
         ElseIf Not File.Exists(result) Then
             OnUI(Function()
                      File.WriteAllLines(result, {String.Join("|", main.MetroComboBox1.Items.Cast(Of Object)), main.MetroTextbox32.Text, main.MetroTextbox55.Text,
@@ -67,17 +59,32 @@ Public Module Wizard
                      Return True
                  End Function)
             App.Answer(DialogResult.OK, seen:=Sub(text) File.AppendAllLines(result, {text}))
-        ElseIf Not Global.FarmingStudio21.My.MySettings.Default.PreviewFirstStart Then
+        ElseIf File.ReadAllLines(result).Last() = "InstallFS" Then
+            File.AppendAllLines(result, {"done"})
+            Environment.Exit(0)
+        Else
             OnUI(Function()
                      main.Button6.PerformClick()
                      main.Button13.PerformClick()
                      Return True
                  End Function)
-        Else
-            Find(Of InstallFS)()
-            File.AppendAllLines(result, {"InstallFS"})
-            ' The main window is hidden behind the setup, so no user closes it here.
-            Environment.Exit(0)
         End If
+    End Sub
+
+    Private Sub Setup(myGames As String, install As String, mods As String)
+        Dim setup = Find(Of InstallFS)()
+        OnUI(Function()
+                 setup.Button25.PerformClick()
+                 setup.MetroTextbox1.Text = "Neuer Bauer"
+                 setup.Button1.PerformClick()
+                 setup.MetroTextbox2.Text = myGames
+                 setup.MetroTextbox3.Text = install
+                 setup.Button2.PerformClick()
+                 setup.MetroTextbox4.Text = mods
+                 setup.Button5.PerformClick()
+                 setup.Button4.PerformClick()
+                 setup.Button9.PerformClick()
+                 Return True
+             End Function)
     End Sub
 End Module
