@@ -12,6 +12,7 @@ Partial Public Class Form1
                 SaveSG()
             End If
             SelectCount = SelectCount + 1
+            SelectedFarmId = MetroComboBox5.SelectedItem
 
             Dim xmlDoc As XDocument = XDocument.Load(SaveGameDialog.SelectedPath + "\farms.xml")
 

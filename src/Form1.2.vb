@@ -433,6 +433,8 @@ Partial Public Class Form1
 
     Dim IsSave As Boolean = False
     Dim SelectCount As Integer = 0
+    ' The farm whose values the farm fields show; SaveSG writes them into it.
+    Dim SelectedFarmId As String
     Public ModFolderDetail As String = ""
     Public CreationData As String = ""
     Public FolderType As String = ""

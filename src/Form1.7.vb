@@ -20,6 +20,10 @@ Partial Public Class Form1
             ' File names are joined to the chosen folder with a backslash, so SelectedPath must
             ' not already end in one for the path to stay as expected.
             Dim doc As XDocument = XDocument.Load(SaveGameDialog.SelectedPath & "\farms.xml")
+            Me.BeginInvoke(Sub()
+                               MetroComboBox5.Items.Clear()
+                               MetroComboBox21.Items.Clear()
+                           End Sub)
             For Each e As XElement In doc.Descendants("farm")
                 Dim game As XAttribute = e.Attribute("farmId")
                 ' game is declared inside the loop, so each posted action captures its own farm's
@@ -94,9 +98,8 @@ Partial Public Class Form1
             Catch ex As Exception
             End Try
 
-            ' Items are only added here and never cleared, so loading another folder appends to
-            ' the names already in MetroComboBox21. The same applies to the farm ids in
-            ' MetroComboBox5.
+            ' MetroComboBox21 and the farm ids in MetroComboBox5 are cleared above, so another
+            ' folder starts with its own lists.
             Try
                 For Each CareerSave As XElement In docCareer.Descendants("settings")
                     Dim savegameName As XElement = CareerSave.Element("savegameName")

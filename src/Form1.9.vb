@@ -241,10 +241,10 @@ Partial Public Class Form1
             End Try
 
             Dim doc3 As XDocument = XDocument.Load(SaveGameDialog.SelectedPath & "\farms.xml")
-            ' Exit For limits the name, colour, loan and interest rate changes to the first farm
-            ' in document order.
+            ' Only the farm chosen in MetroComboBox5 is changed.
             For Each element As XElement In doc3.Descendants("farm")
                 Dim classAttribute As XAttribute = element.Attribute("farmId")
+                If classAttribute.Value <> SelectedFarmId Then Continue For
                 Dim FileNameAttribute As XAttribute = element.Attribute("name")
                 ' If this attribute is missing, the NullReferenceException reaches the outer
                 ' catch, and no file is saved.
@@ -253,25 +253,28 @@ Partial Public Class Form1
             Next
             For Each element As XElement In doc3.Descendants("farm")
                 Dim classAttribute As XAttribute = element.Attribute("farmId")
+                If classAttribute.Value <> SelectedFarmId Then Continue For
                 Dim FileNameAttribute As XAttribute = element.Attribute("color")
                 FileNameAttribute.Value = MetroTextbox47.Text
                 Exit For
             Next
             For Each element As XElement In doc3.Descendants("farm")
                 Dim classAttribute As XAttribute = element.Attribute("farmId")
+                If classAttribute.Value <> SelectedFarmId Then Continue For
                 Dim FileNameAttribute As XAttribute = element.Attribute("loan")
                 FileNameAttribute.Value = MetroTextbox46.Text
                 Exit For
             Next
             For Each element As XElement In doc3.Descendants("farm")
                 Dim classAttribute As XAttribute = element.Attribute("farmId")
+                If classAttribute.Value <> SelectedFarmId Then Continue For
                 Dim FileNameAttribute As XAttribute = element.Attribute("loanAnnualInterestRate")
                 FileNameAttribute.Value = MetroTextbox44.Text
                 Exit For
             Next
-            ' This loop has no Exit For, so every farm in farms.xml gets the same money value.
             For Each element As XElement In doc3.Descendants("farm")
                 Dim classAttribute As XAttribute = element.Attribute("farmId")
+                If classAttribute.Value <> SelectedFarmId Then Continue For
                 Dim FileNameAttribute As XAttribute = element.Attribute("money")
                 FileNameAttribute.Value = MetroTextbox45.Text
 
