@@ -235,20 +235,18 @@ Partial Public Class Form1
                     End Try
                 ElseIf MetroComboBox3.SelectedItem = Metro3ItemMass Then
                     Try
-                        ' doc2.Element returns only the root element, so components are found
-                        ' only when the root itself is named base. Otherwise ODoc is Nothing
-                        ' and this section's Try swallows the error.
-                        Dim ODoc As XElement = doc2.Element("base")
+                        ' The components sit in the root element's base, where the loader reads them.
+                        Dim ODoc As XElement = doc2.Root.Element("base")
                         For Each c As XElement In ODoc.Descendants("components")
                             For Each c2 As XElement In c.Descendants("component")
                                 Dim attribute = c2.Attribute("mass")
                                 Dim attribute2 = c2.Attribute("centerOfMass")
                                 Dim attribute3 = c2.Attribute("solverIterationCount")
                                 ' Mass rows use their own column order: the key is matched
-                                ' against mass, Cell1 goes to centerOfMass, Cell2 to
+                                ' against centerOfMass (Cell1), Cell2 goes to
                                 ' solverIterationCount and Cell3 to mass.
                                 If attribute IsNot Nothing And attribute3 IsNot Nothing Then
-                                    If Cell1 = attribute Then
+                                    If Cell1 = attribute2 Then
                                         attribute2.Value = Cell1
                                         attribute3.Value = Cell2
                                         attribute.Value = Cell3
@@ -399,8 +397,8 @@ Partial Public Class Form1
                 For Each order In doc.Descendants("modDesc")
                     Dim mp = order.Element("multiplayer")
                     Dim multi = mp.Attribute("supported")
-                    ' The Boolean is converted to text, so the file gets "True" or "False".
-                    multi.Value = MetroChecker3.Checked
+                    ' The file gets "true" or "false", the text the loader reads.
+                    multi.Value = LCase(MetroChecker3.Checked.ToString())
                 Next
             Catch ex As Exception
             End Try

@@ -46,7 +46,7 @@ Public Module Data
         Using zip As New ZipFile()
             zip.AddEntry("modDesc.xml", "<?xml version=""1.0"" encoding=""utf-8""?><modDesc descVersion=""43""><author>" & author & "</author><version>" & version & "</version><title><en>" & title & "</en><de>" & title & "</de></title><description><en>A " & title & "</en><de>Ein " & title & "</de></description><iconFilename>icon.dds</iconFilename><multiplayer supported=""true""/><storeItems><storeItem xmlFilename=""xml/vehicle.xml""/></storeItems></modDesc>", Text.Encoding.UTF8)
             zip.AddEntry("icon.dds", New Byte() {0, 1, 2, 3})
-            zip.AddEntry("xml/vehicle.xml", "<?xml version=""1.0"" encoding=""utf-8""?><vehicle><wheels><wheelConfigurations><wheelConfiguration name=""Standard"" brand=""Michelin"" price=""0""/><wheelConfiguration name=""Breit"" brand=""Mitas"" price=""1200""/></wheelConfigurations></wheels><storeData><price>5000</price><lifetime>600</lifetime><category>tractorsS</category></storeData></vehicle>")
+            zip.AddEntry("xml/vehicle.xml", "<?xml version=""1.0"" encoding=""utf-8""?><vehicle><base><components><component centerOfMass=""0 0.5 0"" solverIterationCount=""10"" mass=""7350""/></components></base><wheels><wheelConfigurations><wheelConfiguration name=""Standard"" brand=""Michelin"" price=""0""/><wheelConfiguration name=""Breit"" brand=""Mitas"" price=""1200""/></wheelConfigurations></wheels><storeData><price>5000</price><lifetime>600</lifetime><category>tractorsS</category></storeData></vehicle>")
             zip.Save(file)
         End Using
     End Sub

@@ -22,7 +22,7 @@ Public Class ModTests
     End Sub
 
     <Fact>
-    Public Sub AModLoadsIntoTheEditorAndIsSavedWithTheChangedPrice()
+    Public Sub AModLoadsIntoTheEditorAndIsSavedWithItsChangesKeptOnReload()
         LoadFromList("FS19_Tractor.zip")
         Assert.Equal({"FS19_Tractor.zip"}, App.UI(Function() App.Main.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray()))
         Assert.Equal({"Traktor", "1.0.0.0", "Hans", "43", "xml\vehicle.xml", "5000", "600"},
@@ -31,7 +31,12 @@ Public Class ModTests
         Assert.Equal(6, App.UI(Function() App.Main.MetroComboBox3.Items.Cast(Of Object).Distinct().Count()))
         App.UI(Sub() App.Main.MetroComboBox3.SelectedIndex = 0)
         Assert.Equal({"Standard", "Breit"}, App.UI(Function() App.Main.DataGridView2.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToArray()))
-        App.UI(Sub() App.Main.MetroTextbox5.Text = "7777")
+        App.UI(Sub()
+                   App.Main.MetroComboBox3.SelectedItem = App.Main.Metro3ItemMass
+                   App.Main.DataGridView2.Rows(0).Cells(1).Value = "12"
+                   App.Main.DataGridView2.Rows(0).Cells(2).Value = "8000"
+                   App.Main.MetroTextbox5.Text = "7777"
+               End Sub)
         Dim saved = App.Home & "/saved.zip"
         App.Post(Sub() App.Main.Button20.PerformClick())
         App.Answer(DialogResult.OK, fileName:=saved)
@@ -41,10 +46,24 @@ Public Class ModTests
             zip("xml/vehicle.xml").Extract(vehicle)
             zip("modDesc.xml").Extract(desc)
             Assert.Contains("<price>7777</price>", Text.Encoding.UTF8.GetString(vehicle.ToArray()))
+            Assert.Contains("centerOfMass=""0 0.5 0"" solverIterationCount=""12"" mass=""8000""", Text.Encoding.UTF8.GetString(vehicle.ToArray()))
             Dim modDesc = Text.Encoding.UTF8.GetString(desc.ToArray())
             Assert.Contains("<version>1.0.0.0</version>", modDesc)
             Assert.Contains("<author>Hans</author>", modDesc)
         End Using
+        ' Loaded again, the saved mod shows its multiplayer box and mass edit.
+        File.Copy(saved, App.Mods & "/FS19_Saved.zip")
+        Try
+            LoadFromList("FS19_Saved.zip")
+        Finally
+            File.Delete(App.Mods & "/FS19_Saved.zip")
+        End Try
+        Assert.True(App.UI(Function() App.Main.MetroChecker3.Checked))
+        App.UI(Sub()
+                   App.Main.MetroComboBox3.SelectedIndex = 0
+                   App.Main.MetroComboBox3.SelectedItem = App.Main.Metro3ItemMass
+               End Sub)
+        Assert.Equal({"0 0.5 0", "12", "8000"}, App.UI(Function() App.Main.DataGridView2.Rows(0).Cells.Cast(Of DataGridViewCell).Select(Function(c) CStr(c.Value)).ToArray()))
     End Sub
 
     <Fact>
