@@ -4,6 +4,12 @@ Public Class FileModInfo
     Public FileNamePath As String
     Public FileNameX As String
     Public SelectSavePathFIle As String
+    ' The path last taken from ListView3; the next Show without a card's path reads the list again.
+    Private ListPath As String
+
+    Private Sub FileModInfo_VisibleChanged(sender As Object, e As EventArgs) Handles MyBase.VisibleChanged
+        If Not Visible Then FileNamePath = Nothing
+    End Sub
 
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
         Me.Hide()
@@ -11,17 +17,16 @@ Public Class FileModInfo
 
     ''' <summary>
     ''' A mod card hands in FileNamePath and FileNameX; from the list page nothing is handed in and
-    ''' the mod selected in ListView3 (file name in column 1, path in column 2) is shown.
+    ''' the mod selected in ListView3 (file name in column 1, path in column 2) is shown. Each Show
+    ''' shows the latest of these, also when the window is already open.
     ''' </summary>
-    Private Sub FileModInfo_VisibleChanged(sender As Object, e As EventArgs) Handles MyBase.VisibleChanged
-        If Not Visible Then
-            FileNamePath = Nothing
-            Return
-        End If
+    Public Shadows Sub Show()
+        MyBase.Show()
         Try
-            If String.IsNullOrEmpty(FileNamePath) Then
+            If String.IsNullOrEmpty(FileNamePath) OrElse FileNamePath = ListPath Then
                 FileNameX = Form1.ListView3.SelectedItems(0).SubItems(1).Text
                 FileNamePath = Form1.ListView3.SelectedItems(0).SubItems(2).Text
+                ListPath = FileNamePath
             End If
             Label1.Text = FileNameX
             Label3.Text = Path.GetExtension(FileNamePath)

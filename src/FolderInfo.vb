@@ -16,10 +16,10 @@ Public Class FolderInfo
 
     ''' <summary>
     ''' Form1 sets ModFolderDetail, CreationData, FolderType and FolderName from the selected row
-    ''' before Show.
+    ''' before Show; each Show shows them, also when the window is already open.
     ''' </summary>
-    Private Sub FolderInfo_VisibleChanged(sender As Object, e As EventArgs) Handles MyBase.VisibleChanged
-        If Not Visible Then Return
+    Public Shadows Sub Show()
+        MyBase.Show()
         Try
             Dim files() As String = Directory.GetFiles(Form1.ModFolderDetail, "*", SearchOption.AllDirectories)
             Dim size As ULong = 0

@@ -8,10 +8,11 @@ Public Class LogFix
     End Sub
 
     ''' <summary>
-    ''' The program holds no list of fixes, so a handed-in line gets LF_NoSuggestet.
+    ''' The program holds no list of fixes, so a handed-in line gets LF_NoSuggestet. Each Show
+    ''' shows the line handed in last, also when the window is already open.
     ''' </summary>
-    Private Sub LogFix_VisibleChanged(sender As Object, e As EventArgs) Handles MyBase.VisibleChanged
-        If Not Visible Then Return
+    Public Shadows Sub Show()
+        MyBase.Show()
         Label3.Text = SelectedItemLog
         If String.IsNullOrEmpty(SelectedItemLog) Then
             Label4.Text = LF_SelectEntry

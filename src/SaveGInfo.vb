@@ -9,10 +9,11 @@ Public Class SaveGInfo
 
     ''' <summary>
     ''' Shows the figures of savegame SGSID (savegame1 ...) as careerSavegame.xml and farms.xml
-    ''' hold them; a value the files lack stays empty.
+    ''' hold them; a value the files lack stays empty. Each Show shows the savegame handed in
+    ''' last, also when the window is already open.
     ''' </summary>
-    Private Sub SaveGInfo_VisibleChanged(sender As Object, e As EventArgs) Handles MyBase.VisibleChanged
-        If Not Visible Then Return
+    Public Shadows Sub Show()
+        MyBase.Show()
         Try
             Dim career As XDocument = XDocument.Load(My.Settings.mods & "\" & SGSID & "\careerSavegame.xml")
             Dim farms As XDocument = XDocument.Load(My.Settings.mods & "\" & SGSID & "\farms.xml")

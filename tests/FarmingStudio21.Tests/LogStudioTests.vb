@@ -23,15 +23,20 @@ Public Class LogStudioTests
     End Sub
 
     <Fact>
-    Public Sub DoubleClickingALineOpensLogFixAndTheLogIsSent()
+    Public Sub DoubleClickingALineShowsItInLogFixAndTheLogIsSent()
         ReadLog()
-        App.UI(Sub()
-                   App.Main.ListView4.Items(2).Selected = True
-                   GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(App.Main.ListView4, {EventArgs.Empty})
-               End Sub)
+        Dim doubleClick = Sub(line As Integer) App.UI(Sub()
+                                                          App.Main.ListView4.SelectedItems.Clear()
+                                                          App.Main.ListView4.Items(line).Selected = True
+                                                          GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(App.Main.ListView4, {EventArgs.Empty})
+                                                      End Sub)
+        doubleClick(2)
         Dim fix = App.Open(Of LogFix)()
         Assert.Equal("2026-12-01 10:02 Error: script failed", App.UI(Function() fix.Label3.Text))
         Assert.Equal("Für diesen Eintrag ist kein Lösungsvorschlag vorhanden.", App.UI(Function() fix.Label4.Text))
+        ' With LogFix open, another line's double-click shows that line.
+        doubleClick(1)
+        Assert.Equal("2026-12-01 10:01 Warning: missing texture", App.UI(Function() fix.Label3.Text))
         App.UI(Sub() fix.Button2.PerformClick())
         Dim send = App.Open(Of LogFixSendLog)()
         App.UI(Sub() send.Button1.PerformClick())
