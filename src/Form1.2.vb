@@ -473,9 +473,14 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Busy-waits while pumping messages so the window stays responsive. Clicks and timer ticks can
-    ''' run their handlers during the wait, and the loop keeps one core busy.
+    ''' run their handlers during the wait, and the loop keeps one core busy. A worker thread (the
+    ''' report and the loaders) only waits: pumping there would take the UI thread's messages.
     ''' </summary>
     Sub Sleep(ByVal sleeptime As Integer)
+        If InvokeRequired Then
+            Thread.Sleep(sleeptime)
+            Return
+        End If
         Dim wartezähler As Stopwatch = New Stopwatch()
         wartezähler.Start()
         Do While wartezähler.ElapsedMilliseconds < sleeptime

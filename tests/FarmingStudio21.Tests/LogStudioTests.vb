@@ -47,15 +47,27 @@ Public Class LogStudioTests
     End Sub
 
     <Fact>
-    Public Sub TheReportHoldsEachModsHashAndTheLog()
-        App.FromHome(Function(f) f.Button3)
-        App.UI(Sub() App.Main.Button83.PerformClick())
-        Dim report = App.Home & "/Desktop/Log_Report.txt"
-        App.WaitFor(Function() File.Exists(report) AndAlso File.ReadAllText(report).Contains("Report Created"), 30)
-        Dim text = File.ReadAllText(report)
-        Assert.Contains("FS19_Tractor.zip | Hash: " & App.UI(Function() App.Main.MD5FileHash(App.Mods & "/FS19_Tractor.zip")), text)
-        Assert.Contains("Total: 2 mods", text)
-        Assert.Contains("2026-12-01 10:02 Error: script failed", text)
+    Public Sub TheReportHoldsEachModsHashAndTheLogAndTheWindowAnswersAfterIt()
+        Dim log = App.MyGames & "/log.txt"
+        Dim keep = File.ReadAllText(log)
+        ' More lines than the list shows, so it scrolls while the report is made.
+        File.AppendAllLines(log, Enumerable.Range(1, 30).Select(Function(i) "2026-12-01 11:00 Info: line " & i))
+        Try
+            App.FromHome(Function(f) f.Button3)
+            App.UI(Sub() App.Main.Button83.PerformClick())
+            Dim report = App.Home & "/Desktop/Log_Report.txt"
+            App.WaitFor(Function() File.Exists(report) AndAlso File.ReadAllText(report).Contains("Report Created"), 30)
+            Dim text = File.ReadAllText(report)
+            Assert.Contains("FS19_Tractor.zip | Hash: " & App.UI(Function() App.Main.MD5FileHash(App.Mods & "/FS19_Tractor.zip")), text)
+            Assert.Contains("Total: 2 mods", text)
+            Assert.Contains("2026-12-01 10:02 Error: script failed", text)
+            App.WaitFor(Function()
+                            Dim answer = App.Main.BeginInvoke(Function() Not App.Main.ReportGenerateScroll.Enabled AndAlso App.Main.ListView4.Items(App.Main.ListView4.Items.Count - 1).Text.Contains("END"))
+                            Return answer.AsyncWaitHandle.WaitOne(5000) AndAlso CBool(App.Main.EndInvoke(answer))
+                        End Function, 30)
+        Finally
+            File.WriteAllText(log, keep)
+        End Try
     End Sub
 
     <Fact>
