@@ -117,6 +117,9 @@ Partial Public Class Form1
         PictureBox17.Visible = False
         Label69.Text = ""
     End Sub
+    Private Sub Button99_Click(sender As Object, e As EventArgs) Handles Button99.Click
+        MetroTabControl1.SelectTab(TabPage1)
+    End Sub
     Sub GameData()
         Try
 

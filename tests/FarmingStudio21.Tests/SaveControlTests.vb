@@ -10,13 +10,15 @@ Public Class SaveControlTests
     End Sub
 
     <Fact>
-    Public Sub SaveControlOpensFromHomeWithTheSummaries()
+    Public Sub SaveControlOpensFromHomeWithTheSummariesAndGoesBack()
         App.UI(Sub() App.Main.MetroTabControl1.SelectTab(App.Main.TabPage1))
         Assert.True(App.UI(Function() App.Main.Button98.Visible))
         App.FromHome(Function(f) f.Button98)
         Assert.Same(App.UI(Function() App.Main.TabPage17), App.UI(Function() App.Main.MetroTabControl1.SelectedTab))
         Assert.Equal({"Hof 1 ( Tag 3 )", "Neue Fahrzeuge: 100", "Kontostand: 120000 | Kredit: 0", "Hof 2 ( Tag 3 )"},
                      App.UI(Function() {App.Main.Label200.Text, App.Main.Label214.Text, App.Main.Label363.Text, App.Main.Label222.Text}))
+        App.UI(Sub() App.Main.Button99.PerformClick())
+        Assert.Same(App.UI(Function() App.Main.TabPage1), App.UI(Function() App.Main.MetroTabControl1.SelectedTab))
     End Sub
 
     <Fact>
