@@ -241,7 +241,7 @@ Partial Public Class Form1
             End Try
 
             Dim doc3 As XDocument = XDocument.Load(SaveGameDialog.SelectedPath & "\farms.xml")
-            ' Only the farm chosen in MetroComboBox5 is changed.
+            ' Only the farm whose values the fields show (SelectedFarmId) is changed.
             For Each element As XElement In doc3.Descendants("farm")
                 Dim classAttribute As XAttribute = element.Attribute("farmId")
                 If classAttribute.Value <> SelectedFarmId Then Continue For
