@@ -113,10 +113,6 @@ Partial Public Class Form1
     ''' The outer Try only catches errors outside those blocks.
     ''' </summary>
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Under Mono, ShowInTaskbar = False below recreates the handle and raises Load again.
-        Static loaded As Boolean
-        If loaded Then Exit Sub
-        loaded = True
         Try
             ' The form still loads while hidden at opacity 0 and out of the taskbar, so every step
             ' below still runs behind InstallFS.
@@ -287,6 +283,7 @@ Partial Public Class Form1
 
 
             Try
+                ListView2.Items.Clear()
                 LoadListViewItems(ListView2, Modpath & "\Mod_path.fs")
             Catch ex As Exception
 
@@ -294,6 +291,7 @@ Partial Public Class Form1
 
 
             Try
+                MetroComboBox1.Items.Clear()
                 If ListView2.Items.Count <> 0 Then
                     For I = 0 To ListView2.Items.Count - 1
                         MetroComboBox1.Items.Add(ListView2.Items(I).SubItems(0).Text)

@@ -16,6 +16,8 @@ Public Module Wizard
     Public Sub Main(args() As String)
         Dim driver As New Thread(Sub() Drive(args(0), args(1), args(2), args(3))) With {.IsBackground = True}
         driver.Start()
+        ' The pointer over the window's place, where a user's is when the program comes up.
+        Cursor.Position = New Point(Screen.PrimaryScreen.Bounds.Width \ 2, Screen.PrimaryScreen.Bounds.Height \ 2)
         Global.FarmingStudio21.My.MyApplication.Main(New String() {})
     End Sub
 
@@ -36,14 +38,9 @@ Public Module Wizard
 
     Private Sub Drive(result As String, myGames As String, install As String, mods As String)
         Dim main = Find(Of Form1)()
-        ' Form1_Load ends with the language list and LoadFS21, which hides the loading picture.
-        App.WaitFor(Function()
-                        Try
-                            Return OnUI(Function() main.cb_language.Items.Count > 0 AndAlso Not main.PictureBox17.Visible)
-                        Catch ex As InvalidOperationException
-                            Return False
-                        End Try
-                    End Function, 60)
+        ' Form1_Load ends with the language list and LoadFS21, which hides the loading picture; it
+        ' is watched from here, as a call on the UI thread would change the order of its messages.
+        App.WaitFor(Function() main.cb_language.Items.Count > 0 AndAlso Not main.PictureBox17.Visible, 60)
         Dim settings = Global.FarmingStudio21.My.MySettings.Default
         If settings.PreviewFirstStart Then
             File.AppendAllLines(result, {"InstallFS"})

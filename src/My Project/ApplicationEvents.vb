@@ -1,0 +1,14 @@
+Namespace My
+
+    Partial Friend Class MyApplication
+
+        ''' <summary>
+        ''' Under Mono, ShowInTaskbar = False in Form1_Load makes the window anew, and a cursor
+        ''' message can still come for the old window; Mono's SetCursor then throws, which would end
+        ''' the program. That exception alone is let pass.
+        ''' </summary>
+        Private Sub MyApplication_UnhandledException(sender As Object, e As ApplicationServices.UnhandledExceptionEventArgs) Handles Me.UnhandledException
+            e.ExitApplication = e.Exception.TargetSite.Name <> "SetCursor"
+        End Sub
+    End Class
+End Namespace
