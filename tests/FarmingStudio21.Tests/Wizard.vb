@@ -7,17 +7,18 @@ Imports FarmingStudio21
 ''' arguments): on the first run it fills in the wizard as a new user does; after that restart it
 ''' writes what the main window shows to the file named by its argument and opens a map mod in
 ''' Mod Studio, whose message it adds before the program restarts; then it starts the setup again
-''' from the settings page ("Einrichtungsassistent Starten"); when the setup is back it adds
-''' "InstallFS" and goes through it with another mod folder, and after that restart it adds "done"
-''' and ends.
+''' from the settings page ("Einrichtungsassistent Starten"); when the setup is back it adds the
+''' topmost window's name and "InstallFS" and goes through it with another mod folder, and after
+''' that restart it adds "done" and ends.
 ''' </summary>
 Public Module Wizard
     <STAThread>
     Public Sub Main(args() As String)
         Dim driver As New Thread(Sub() Drive(args(0), args(1), args(2), args(3))) With {.IsBackground = True}
         driver.Start()
-        ' The pointer over the window's place, where a user's is when the program comes up.
-        Cursor.Position = New Point(Screen.PrimaryScreen.Bounds.Width \ 2, Screen.PrimaryScreen.Bounds.Height \ 2)
+        ' The pointer over the window's place, where a user's is when the program comes up; after
+        ' "Einrichtungsassistent Starten" it stays on that button.
+        If Not File.Exists(args(0)) Then Cursor.Position = New Point(Screen.PrimaryScreen.Bounds.Width \ 2, Screen.PrimaryScreen.Bounds.Height \ 2)
         Global.FarmingStudio21.My.MyApplication.Main(New String() {})
     End Sub
 
@@ -43,6 +44,11 @@ Public Module Wizard
         App.WaitFor(Function() main.cb_language.Items.Count > 0 AndAlso Not main.PictureBox17.Visible, 60)
         Dim settings = Global.FarmingStudio21.My.MySettings.Default
         If settings.PreviewFirstStart Then
+            ' After the setup again, the window on top once the start has settled (xwininfo lists the
+            ' topmost first).
+            Thread.Sleep(5000)
+            Dim windows = Process.Start(New ProcessStartInfo("xwininfo", "-root -children") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            File.AppendAllLines(result, {Text.RegularExpressions.Regex.Match(windows.StandardOutput.ReadToEnd(), """(FarmingStudio21|InstallFS)""").Groups(1).Value})
             File.AppendAllLines(result, {"InstallFS"})
             Setup(myGames, install, mods & "2")
         ElseIf Not settings.FirstStart Then
@@ -62,6 +68,7 @@ Public Module Wizard
         Else
             OnUI(Function()
                      main.Button6.PerformClick()
+                     Cursor.Position = main.Button13.PointToScreen(New Point(main.Button13.Width \ 2, main.Button13.Height \ 2))
                      main.Button13.PerformClick()
                      Return True
                  End Function)

@@ -29,6 +29,8 @@ Public Class WizardTests
         Dim shown = File.ReadAllLines(result)
         Assert.Equal({"Standard Mods", myGames, install, "steam://rungameid/787860", myGames & "\log.txt", "Neuer Bauer"}, shown.Take(6))
         Assert.Contains("Diese Funktion wird noch nicht Unterstützt...", shown(7))
+        ' The setup again comes up above the main window.
+        Assert.Equal("InstallFS", shown(shown.Length - 3))
         ' The setup again puts its profile first and keeps the earlier one once.
         Dim profiles As New List(Of String)
         Using reader As New BinaryReader(File.OpenRead(home & "/FarmingStudio21/ModFolder/Mod_path.fs"))
