@@ -48,8 +48,7 @@ Public Module Wizard
             ' topmost first).
             Thread.Sleep(5000)
             Dim windows = Process.Start(New ProcessStartInfo("xwininfo", "-root -children") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-            File.AppendAllLines(result, {Text.RegularExpressions.Regex.Match(windows.StandardOutput.ReadToEnd(), """(FarmingStudio21|InstallFS)""").Groups(1).Value})
-            File.AppendAllLines(result, {"InstallFS"})
+            File.AppendAllLines(result, {Text.RegularExpressions.Regex.Match(windows.StandardOutput.ReadToEnd(), """(FarmingStudio21|InstallFS)""").Groups(1).Value, "InstallFS"})
             Setup(myGames, install, mods & "2")
         ElseIf Not settings.FirstStart Then
             Setup(myGames, install, mods)
