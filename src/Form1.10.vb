@@ -72,7 +72,8 @@ Partial Public Class Form1
                 End If
             Next
         Catch ex As Exception
-
+            SelectCount = 0
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -125,7 +126,7 @@ Partial Public Class Form1
     Private Sub Button45_Click(sender As Object, e As EventArgs) Handles Button45.Click
         Try
             For Each lvItem As ListViewItem In ListView2.SelectedItems
-                Process.Start(ListView2.SelectedItems(0).SubItems(1).Text)
+                Process.Start(lvItem.SubItems(1).Text)
 
             Next
         Catch ex As Exception
@@ -150,7 +151,7 @@ Partial Public Class Form1
                             Dim fname As String = System.IO.Path.GetFileName(itemsel)
 
 
-                            If itemsel = fname Then
+                            If fname = mAttribute.Value + ".zip" Then
                                 MsgBox(itemsel & "--" & fname)
                                 Return True
 
@@ -167,7 +168,8 @@ Partial Public Class Form1
 
             Return False
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Return False
         End Try
 
     End Function
@@ -272,11 +274,12 @@ Partial Public Class Form1
                     End If
 
                 Catch ex As Exception
+                    Throw
                 End Try
 
 
             Catch ex As Exception
-
+                Throw
             End Try
 
         Catch ex As Exception
@@ -289,6 +292,12 @@ Partial Public Class Form1
     End Sub
 
     Private Sub client_DownloadFileCompleted(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs) Handles client.DownloadFileCompleted
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message)
+            PictureBox17.Visible = False
+            Label69.Visible = False
+            Return
+        End If
         If LoadSyncCount >= 1 AndAlso LoadSyncCount <= ListBox3.Items.Count Then
             ListBox3.Items.RemoveAt(LoadSyncCount - 1)
         End If
