@@ -80,14 +80,14 @@ Partial Public Class Form1
                     File.Delete(My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\FarmingStudio21\sendlang_.txt")
 
                     ' The report has already gone out at this point. A failure of the language
-                    ' file upload is swallowed without any message.
+                    ' file upload is shown in a message box.
                     Try
                         client.Encoding = System.Text.Encoding.Default
                         client.Headers.Add("Content-Type", "binary/octet-stream")
                         Dim arrResponse2 As Byte() = client.UploadFile(My.Settings.ReportServer & "FarmingStudio20/bug/report.php", "POST", SendLang.FileName)
                         Dim strResponse2 As String = System.Text.Encoding.UTF8.GetString(arrResponse2, 0, arrResponse2.Length)
                     Catch ex As Exception
-
+                        MsgBox(ex.Message)
                     End Try
                 End If
             End If
@@ -140,11 +140,11 @@ Partial Public Class Form1
     End Sub
 
     Sub SaveSwitch()
-        PictureBox16.Visible = True
+        Me.Invoke(New MethodInvoker(Sub() PictureBox16.Visible = True))
 
-        ListView6.Items.Add("OK").SubItems.Add("Starte Umzug")
+        Me.Invoke(New MethodInvoker(Sub() ListView6.Items.Add("OK").SubItems.Add("Starte Umzug")))
         Sleep(2000)
-        ListView6.Items.Add("OK").SubItems.Add("Die Kartons werden gepackt...")
+        Me.Invoke(New MethodInvoker(Sub() ListView6.Items.Add("OK").SubItems.Add("Die Kartons werden gepackt...")))
         Sleep(2000)
 
         ' Only SwitchPath is tested. If it already exists, SwitchPath1 and SwitchPath2 are not
@@ -170,30 +170,36 @@ Partial Public Class Form1
         ' With MetroSwitch8 off, the move only writes the two log lines and makes sure the folders
         ' exist; no copy or zip happens.
         If MetroSwitch8.Checked = True Then
-            ListView6.Items.Add("OK").SubItems.Add("Backup wird Erstellt...")
+            Me.Invoke(New MethodInvoker(Sub() ListView6.Items.Add("OK").SubItems.Add("Backup wird Erstellt...")))
 
             ' The watcher is started before the copies so that each file written into SwitchPath
             ' is listed in ListView6 by the handlers below. The 64 KB buffer leaves more room than
             ' the default 8 KB before events are lost during a bulk copy.
             directoryX = New System.IO.FileSystemWatcher(SwitchPath)
+            directoryX.SynchronizingObject = Me
             directoryX.EnableRaisingEvents = True
             directoryX.IncludeSubdirectories = True
             directoryX.InternalBufferSize = 65536
 
             ' Both copies overwrite existing files. The second source is the folder chosen in the
             ' dialog, the same value stored in SaveSwitchPath.
-            My.Computer.FileSystem.CopyDirectory(SaveGamePath, SwitchPath1, True)
-            My.Computer.FileSystem.CopyDirectory(FolderBrowserDialog1.SelectedPath, SwitchPath2, True)
+            Try
+                My.Computer.FileSystem.CopyDirectory(SaveGamePath, SwitchPath1, True)
+                My.Computer.FileSystem.CopyDirectory(FolderBrowserDialog1.SelectedPath, SwitchPath2, True)
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
             Sleep(2000)
 
 
             Try
-                ' Dots, colons and spaces from the text form of Now become underscores so the
-                ' stamp can sit in a file name. For example, 18:05:09 becomes 18_05_09. Other
-                ' separators pass through unchanged.
+                ' Dots, colons, slashes and spaces from the text form of Now become underscores
+                ' so the stamp can sit in a file name. For example, 18:05:09 becomes 18_05_09.
+                ' Other separators pass through unchanged.
                 Nowi = Now
                 Nowi = Nowi.Replace(".", "_")
                 Nowi = Nowi.Replace(":", "_")
+                Nowi = Nowi.Replace("/", "_")
                 Nowi = Nowi.Replace(" ", "_")
 
                 Using zip As ZipFile = New ZipFile()
