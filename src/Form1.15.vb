@@ -67,10 +67,10 @@ ZWERR:
                         ExtractFileToDirectoryMD(ListView8.Items.Item(sums).SubItems(2).Text, ModCheck & sums & "\")
                     Next
                     ' A modDesc without iconFilename or title/en, or an icon extraction error,
-                    ' throws and ends this whole loop, so later mods get no icon line and show no
+                    ' throws and skips only that mod, which then gets no icon line and shows no
                     ' picture.
-                    Try
-                        For sumr As Integer = 0 To ListView8.Items.Count - 1
+                    For sumr As Integer = 0 To ListView8.Items.Count - 1
+                        Try
                             ' Only a modDesc.xml directly in the slot folder counts; a mod without
                             ' one gets no metadata and no card.
                             If File.Exists(ModCheck & sumr & "\" & "modDesc.xml") Then
@@ -78,21 +78,28 @@ ZWERR:
                                 For Each it As XElement In fh.Descendants("modDesc")
                                     Dim xicon As XElement = it.Element("iconFilename")
                                     Dim xtitle As XElement = it.Element("title").Element("en")
-                                    Dim sw As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(ModCheck & sumr & "\" & sumr & ".txt", True)
-                                    sw.WriteLine(xicon.Value)
-                                    sw.WriteLine(xtitle.Value)
-                                    sw.Close()
+                                    Using sw As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(ModCheck & sumr & "\" & sumr & ".txt", True)
+                                        sw.WriteLine(xicon.Value)
+                                        sw.WriteLine(xtitle.Value)
+                                        sw.Close()
+                                    End Using
                                     Sleep(50)
                                     ExtractFileToDirectoryIC(ListView8.Items.Item(sumr).SubItems(2).Text, ModCheck & sumr, xicon.Value)
                                 Next
                             End If
-                        Next
-                    Catch ex As Exception
+                        Catch ex As Exception
 
-                    End Try
+                        End Try
+                    Next
 zrs:
 
+                    Dim oldCards(FlowLayoutPanel1.Controls.Count - 1) As Control
+                    FlowLayoutPanel1.Controls.CopyTo(oldCards, 0)
                     FlowLayoutPanel1.Controls.Clear()
+                    For Each oldCard As Control In oldCards
+                        ReleaseCardImages(oldCard)
+                        oldCard.Dispose()
+                    Next
 errz:
                     ' Count is the number of top-level files in modpath; slots 0 to Count are
                     ' checked, and only those with an extracted modDesc.xml get a card.
@@ -155,9 +162,8 @@ SetSwitchSfftyright:
                             ' The handler is attached only after Checked is set from the file
                             ' name, so setting the initial state never triggers a rename.
                             AddHandler Switch.CheckedChanged, AddressOf switch_done_clicked
-                            ' Needs at least two rows in ListView8; with fewer this throws and the
-                            ' outer Catch ends the refresh.
-                            ListView8.Items(1).Selected = True
+                            ' Selects the second row of ListView8 when there is one.
+                            If ListView8.Items.Count > 1 Then ListView8.Items(1).Selected = True
 
                             btn = New Button
                             PanelL.Controls.Add(btn)
@@ -406,9 +412,8 @@ LaT_:
 
     End Sub
     ''' <summary>
-    ''' Renames the archive between .zip and .notuse. The switch text still holds the name from the
-    ''' last refresh, so toggling again before a refresh points at a file that no longer exists and
-    ''' the exception is swallowed; the button label prompts that refresh.
+    ''' Renames the archive between .zip and .notuse and keeps the switch text on the current file
+    ''' name; the button label prompts a refresh.
     ''' </summary>
     Private Sub switch_done_clicked(sender As Object, isChecked As Boolean)
         Try
@@ -418,8 +423,10 @@ LaT_:
                 ' RenameFile takes the new name only, without a folder; Replace acts on every
                 ' occurrence in the name.
                 My.Computer.FileSystem.RenameFile(My.Settings.modpath & "\" & clickedbtn.Text, clickedbtn.Text.Replace(".notuse", ".zip"))
+                clickedbtn.Text = clickedbtn.Text.Replace(".notuse", ".zip")
             ElseIf Not clickedbtn.Checked Then
                 My.Computer.FileSystem.RenameFile(My.Settings.modpath & "\" & clickedbtn.Text, clickedbtn.Text.Replace(".zip", ".notuse"))
+                clickedbtn.Text = clickedbtn.Text.Replace(".zip", ".notuse")
             End If
         Catch ex As Exception
 
@@ -448,7 +455,7 @@ LaT_:
 
 
     ''' <summary>
-    ''' No Try here: errors reach the caller's Catch, which ends the metadata loop. EndsWith lets
+    ''' No Try here: errors reach the caller's Catch, which skips that mod. EndsWith lets
     ''' iconFilename match an entry path inside the archive.
     ''' </summary>
     Sub ExtractFileToDirectoryIC(ByVal zipFileNameIC As String, ByVal outputDirectoryIC As String, iconFullName As String)
@@ -487,6 +494,24 @@ LaT_:
             Return False
         End Try
     End Function
+
+    Private Sub ReleaseCardImages(ByVal card As Control)
+        For Each child As Control In card.Controls
+            ReleaseCardImages(child)
+        Next
+        Dim pb As PictureBox = TryCast(card, PictureBox)
+        If pb IsNot Nothing AndAlso pb.Image IsNot Nothing AndAlso pb.Image IsNot pb.ErrorImage Then
+            Dim pbImg As Image = pb.Image
+            pb.Image = Nothing
+            pbImg.Dispose()
+        End If
+        Dim bt As Button = TryCast(card, Button)
+        If bt IsNot Nothing AndAlso bt.Image IsNot Nothing Then
+            Dim btImg As Image = bt.Image
+            bt.Image = Nothing
+            btImg.Dispose()
+        End If
+    End Sub
 
     Private Sub Button114_Click(sender As Object, e As EventArgs)
         ' Button113 checks Label296 to decide a mod folder is set but lists My.Settings.modpath;
@@ -536,10 +561,11 @@ Re:
             End If
 
             Nowi = Now
-            ' Colons are not allowed in Windows file names; dots and colons in the date text
-            ' become underscores, so names differ per second.
+            ' Colons are not allowed in Windows file names; dots, colons and slashes in the date
+            ' text become underscores, so names differ per second.
             Nowi = Nowi.Replace(".", "_")
             Nowi = Nowi.Replace(":", "_")
+            Nowi = Nowi.Replace("/", "_")
             Using zip As ZipFile = New ZipFile()
                 ' Reads the savegame from My.Settings.mods, while the zip is written under Bpath.
                 zip.AddDirectory(My.Settings.mods & "\" & "savegame1")
@@ -615,6 +641,7 @@ re:
             Nowi = Now
             Nowi = Nowi.Replace(".", "_")
             Nowi = Nowi.Replace(":", "_")
+            Nowi = Nowi.Replace("/", "_")
             Using zip As ZipFile = New ZipFile()
                 zip.AddDirectory(My.Settings.mods & "\" & "savegame2")
                 zip.Save(Bpath & "\" & "savegame2" & "\" & "savegame2_" & Nowi & ".zip")
@@ -647,6 +674,7 @@ re:
             Nowi = Now
             Nowi = Nowi.Replace(".", "_")
             Nowi = Nowi.Replace(":", "_")
+            Nowi = Nowi.Replace("/", "_")
             Using zip As ZipFile = New ZipFile()
                 zip.AddDirectory(My.Settings.mods & "\" & "savegame3")
                 zip.Save(Bpath & "\" & "savegame3" & "\" & "savegame3_" & Nowi & ".zip")
