@@ -69,7 +69,7 @@ Partial Public Class Form1
                     If CVersion = MyData1 Then
                         Label153.Text = "Operational"
                         Label153.BackColor = Color.FromArgb(92, 184, 92)
-                    ElseIf CVersion < MyData1 Then
+                    ElseIf Val(CVersion) < Val(MyData1) Then
                         Label153.Text = "UPDATE"
                         Label153.BackColor = Color.DarkOrange
                         UpdateFound = True
@@ -503,12 +503,13 @@ Partial Public Class Form1
             Label69.Text = LoadModFolder
             Sleep(3000)
 
+            Dim ZipTotal As Integer = Directory.GetFiles(My.Settings.modpath).Count(Function(f) Path.GetExtension(f) = ".zip")
             For Each filex As String In Directory.GetFiles(My.Settings.modpath)
                 If (Path.GetExtension(filex) = ".zip") Then
                     ListView1.Items.Add(Path.GetFileName(filex)).SubItems.Add(filex)
                     LoadCount = LoadCount + 1
 
-                    Label69.Text = LoadModFolder & LoadCount & "/" & filex.Count
+                    Label69.Text = LoadModFolder & LoadCount & "/" & ZipTotal
                 End If
             Next
 
