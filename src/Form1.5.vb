@@ -72,7 +72,8 @@ Partial Public Class Form1
 
             PictureBox19.Image = Nothing
         Catch ex As Exception
-
+            PictureBox17.Visible = False
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -171,10 +172,9 @@ Partial Public Class Form1
                         For Each ElementMotorized As XElement In element.Descendants("motorized")
                             For Each ElementConsumerConfigurations As XElement In ElementMotorized.Descendants("consumerConfigurations")
                                 For Each ElementConsumerConfiguration As XElement In ElementConsumerConfigurations.Descendants("consumerConfiguration")
-                                    ' Consumers are collected from the whole
-                                    ' consumerConfigurations element, not from the current
+                                    ' Consumers are collected from the current
                                     ' consumerConfiguration.
-                                    For Each ElementConsumer As XElement In ElementConsumerConfigurations.Descendants("consumer")
+                                    For Each ElementConsumer As XElement In ElementConsumerConfiguration.Descendants("consumer")
 
                                         ' fillUnitIndex is required here in the same way name is
                                         ' in the other views.
@@ -284,6 +284,7 @@ Partial Public Class Form1
                                                         For Each ElementFillUnitConfigurationt As XElement In ElementFillUnitConfigurationst.Descendants("fillUnitConfiguration")
                                                             For Each ElementFillUnitst As XElement In ElementFillUnitConfigurationt.Descendants("fillUnits")
                                                                 For Each ElementFillUnitt As XElement In ElementFillUnitst.Descendants("fillUnit")
+                                                                    If ElementFillUnitt IsNot ElementFillUnit Then Continue For
 
                                                                     Dim AttributeUnitt = ElementFillUnitt.Attribute("unit")
                                                                     Dim AttributeshowOnHudt = ElementFillUnitt.Attribute("showOnHud")
@@ -408,6 +409,7 @@ Partial Public Class Form1
 
 
     Private Sub MetroComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles MetroComboBox2.SelectedIndexChanged
+        Try
         Dim xml As XDocument = XDocument.Load(Opath + "\" & MetroComboBox2.SelectedItem)
 
         For Each element As XElement In xml.Descendants("vehicle") ' elements you need to read ,
@@ -427,6 +429,9 @@ Partial Public Class Form1
 
             Next
         Next
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
 
