@@ -9,9 +9,9 @@ Partial Public Class Form1
     ''' <summary>
     ''' Every control change is posted with BeginInvoke, so this method can run off the UI thread.
     ''' The files are read on the calling thread, and the posted actions run later on the UI thread
-    ''' in the order they were posted. The outer Try swallows every failure. If farms.xml or
-    ''' careerSavegame.xml cannot be loaded, control jumps past the final two posts, so PictureBox17
-    ''' and Label69 stay visible.
+    ''' in the order they were posted. If farms.xml or careerSavegame.xml cannot be loaded, control
+    ''' jumps past the final two posts to the outer Catch, which hides PictureBox17 and Label69 and
+    ''' shows the error message.
     ''' </summary>
     Sub LoadSaveGame()
         Try
@@ -342,6 +342,11 @@ Partial Public Class Form1
                                Label69.Visible = False
                            End Sub)
         Catch ex As Exception
+            Me.BeginInvoke(Sub()
+                               PictureBox17.Visible = False
+                               Label69.Visible = False
+                               MsgBox(ex.Message)
+                           End Sub)
         End Try
     End Sub
 
