@@ -88,7 +88,7 @@ Partial Public Class Form1
                 End If
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
