@@ -177,8 +177,8 @@ Public Class LoadDDSU
                     ' The converter turns any source pixel format into 32bpp BGRA. Dither, palette
                     ' and alpha threshold only matter for indexed targets, so they do not change
                     ' this 32-bit result.
-                    If CreateFormatConverter(pIFactory, pConverter) = S_OK AndAlso
-                            InitializeFormatConverter(pConverter, pBFrame, GUID_WICPixelFormat32bppBGRA,
+                    If CreateFormatConverter(pIFactory, pConverter) = S_OK Then
+                        If InitializeFormatConverter(pConverter, pBFrame, GUID_WICPixelFormat32bppBGRA,
                             WICBitmapDitherType.WICBitmapDitherTypeNone,
                             IntPtr.Zero, 0.0, WICBitmapPaletteType.WICBitmapPaletteTypeMedianCut) = S_OK Then
                         ' The converter output cannot be locked, so it is copied into a bitmap
@@ -211,6 +211,7 @@ Public Class LoadDDSU
                                 End If
                             End If
                             Marshal.Release(pIBitmap)
+                        End If
                         End If
                         Marshal.Release(pConverter)
                     End If
