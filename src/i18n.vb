@@ -62,19 +62,20 @@ Public Class i18n
         language = lang
         ' The file for lang must exist; if it does not, the read throws out of Change before any
         ' text is applied.
-        Dim langFullText() As String = My.Computer.FileSystem.ReadAllText(languagePath & lang & ".lng").Split(vbCrLf)
+        Dim langFullText() As String = My.Computer.FileSystem.ReadAllText(languagePath & lang & ".lng").Split(New String() {vbCrLf, vbLf, vbCr}, StringSplitOptions.None)
 
         For Each line As String In langFullText
             ' Blank lines are skipped so they never reach the "=" split.
             If Not line = "" Then
-                ' Only the text between the first and second "=" becomes the value, so a
-                ' translation that itself contains "=" is cut there. A line without "=" has no
-                ' tmp(1); that exception is not caught in Change, so no control gets updated.
-                Dim tmp() As String = line.Split("=")
+                ' The text before the first "=" is the key and everything after it is the
+                ' value, so a translation may itself contain "=". A line without "=" is skipped.
+                Dim tmp() As String = line.Split(New Char() {"="c}, 2)
                 ' Removing before adding lets a later duplicate key replace an earlier one,
                 ' because Add alone throws ArgumentException on a duplicate.
-                variables.Remove(tmp(0))
-                variables.Add(tmp(0), tmp(1))
+                If tmp.Length = 2 Then
+                    variables.Remove(tmp(0))
+                    variables.Add(tmp(0), tmp(1))
+                End If
             End If
         Next
 
@@ -83,9 +84,10 @@ Public Class i18n
 
     Public Sub Changed(ByVal variables As Dictionary(Of String, String))
 
-        ' Every assignment below shares this one Try, and the first exception silently ends the
-        ' rest. Controls set before it show the new language, and the ones after it keep their old
-        ' text. An IO failure while Lang appends a missing key also ends up here.
+        ' Every assignment below shares this one Try, and the first exception ends the rest and
+        ' is shown in a message box. Controls set before it show the new language, and the ones
+        ' after it keep their old text. An IO failure while Lang appends a missing key is ignored
+        ' there, so the lookup still returns the placeholder.
         Try
 
             ' Form1 here, and the other form names below, refer to the Visual Basic default form
@@ -423,7 +425,7 @@ Public Class i18n
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -445,7 +447,10 @@ Public Class i18n
             ' Writes to the file named by the language field, which Change set just before
             ' reading, so the entry goes into the file that lacked the key. Append mode (True)
             ' keeps the existing entries.
-            My.Computer.FileSystem.WriteAllText(languagePath & language & ".lng", t, True)
+            Try
+                My.Computer.FileSystem.WriteAllText(languagePath & language & ".lng", t, True)
+            Catch
+            End Try
             Lang = "Text not translated"
 
         End Try
