@@ -357,11 +357,13 @@ Partial Public Class Form1
             ' Sending needs at least 101 characters, because the test is strictly greater than
             ' 100.
             If MetroTextbox65.Text.Length > 100 Then
-                ' Now is turned into text in the current culture. Dots and colons are replaced so
-                ' the text can be part of a file name; for example, "13:45:10" becomes "13_45_10".
+                ' Now is turned into text in the current culture. Dots, colons and slashes are
+                ' replaced so the text can be part of a file name; for example, "13:45:10" becomes
+                ' "13_45_10".
                 Nowi = Now()
                 Nowi = Nowi.Replace(".", "_")
                 Nowi = Nowi.Replace(":", "_")
+                Nowi = Nowi.Replace("/", "_")
                 Dim sw As StreamWriter
                 ' The FarmingStudio21 folder under Documents must already exist, because
                 ' StreamWriter does not create missing directories.
