@@ -134,6 +134,21 @@ Public Class ModTests
     End Sub
 
     <Fact>
+    Public Sub ASingleModInTheFolderGetsItsCard()
+        Dim folder = App.Home & "/onemod"
+        Directory.CreateDirectory(folder)
+        Data.MakeMod(folder & "/FS19_Only.zip", "Einzel", "1.0", "E")
+        Dim settings = Global.FarmingStudio21.My.MySettings.Default
+        settings.modpath = folder
+        Try
+            LoadCards()
+        Finally
+            settings.modpath = App.Mods
+        End Try
+        Assert.Equal({"Version: 1.0", "Author: E", "Beschreibung: A Einzel"}, CardTexts(Cards().Single()))
+    End Sub
+
+    <Fact>
     Public Sub ACardsButtonsOpenFileModInfoAndTheEditor()
         LoadCards()
         Dim buttons = App.UI(Function() Cards().SelectMany(Function(c) c.Controls.Cast(Of Control)().SelectMany(Function(p) p.Controls.OfType(Of Button)())).Where(Function(b) b.Text = "FS19_Tractor.zip").ToArray())

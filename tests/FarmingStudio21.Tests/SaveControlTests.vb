@@ -40,5 +40,11 @@ Public Class SaveControlTests
         Using archive = Ionic.Zip.ZipFile.Read(zip)
             Assert.Contains("careerSavegame.xml", archive.EntryFileNames)
         End Using
+        ' Where the date is written with slashes, they must not become folders.
+        App.UI(Sub()
+                   Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+                   App.Main.Button100.PerformClick()
+               End Sub)
+        Assert.Contains(Directory.GetFiles(App.Home & "/FarmingStudio21/SGBackup/savegame1"), Function(f) f.EndsWith("M.zip"))
     End Sub
 End Class

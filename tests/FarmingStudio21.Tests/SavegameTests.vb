@@ -71,4 +71,21 @@ Public Class SavegameTests
         App.UI(Sub() App.Main.Button25.PerformClick())
         Assert.Contains("name=""Zweiter Hof""", File.ReadAllText(other & "/farms.xml"))
     End Sub
+
+    <Fact>
+    Public Sub AFolderWithoutASavegameIsReported()
+        Dim folder = App.Home & "/nosave"
+        Directory.CreateDirectory(folder)
+        Dim settings = Global.FarmingStudio21.My.MySettings.Default
+        settings.mods = folder
+        Try
+            App.FromHome(Function(f) f.Button1)
+            App.Post(Sub() App.Main.Button9.PerformClick())
+            App.Answer(DialogResult.OK)
+            Assert.Contains("farms.xml", App.Answer(DialogResult.OK, 30))
+        Finally
+            settings.mods = App.MyGames
+        End Try
+        Assert.False(App.UI(Function() App.Main.PictureBox17.Visible))
+    End Sub
 End Class

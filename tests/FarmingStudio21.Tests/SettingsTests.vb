@@ -86,6 +86,27 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub ALanguageFileWithWindowsLineEndsLoadsWhole()
+        Dim locale = Application.StartupPath & "/Locale/"
+        ' A value holding "=", as a translator may write it.
+        Dim lines = File.ReadAllText(locale & "German.lng").Split(ChrW(13)).Where(Function(l) l <> "").Select(Function(l) If(l.StartsWith("SS_News_lbl="), "SS_News_lbl=News = Neu", l))
+        File.WriteAllText(locale & "Windows.lng", String.Join(vbCrLf, lines))
+        Try
+            App.UI(Sub()
+                       App.Main.cb_language.Items.Add("Windows")
+                       App.Main.cb_language.SelectedItem = "Windows"
+                   End Sub)
+            Assert.Equal("News = Neu", App.UI(Function() App.Main.Label18.Text))
+        Finally
+            App.UI(Sub()
+                       App.Main.cb_language.SelectedItem = "German"
+                       App.Main.cb_language.Items.Remove("Windows")
+                   End Sub)
+            File.Delete(locale & "Windows.lng")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub AnOwnTranslationIsUploadedWithItsReport()
         Dim own = Application.StartupPath & "/Locale/Bairisch.lng"
         File.WriteAllText(own, "SS_News_lbl=Neiigkeitn")
