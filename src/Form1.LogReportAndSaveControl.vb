@@ -360,14 +360,14 @@ Partial Public Class Form1
                 ' Now is turned into text in the current culture. Dots, colons and slashes are
                 ' replaced so the text can be part of a file name; for example, "13:45:10" becomes
                 ' "13_45_10".
-                Nowi = Now()
-                Nowi = Nowi.Replace(".", "_")
-                Nowi = Nowi.Replace(":", "_")
-                Nowi = Nowi.Replace("/", "_")
+                NowForFileName = Now()
+                NowForFileName = NowForFileName.Replace(".", "_")
+                NowForFileName = NowForFileName.Replace(":", "_")
+                NowForFileName = NowForFileName.Replace("/", "_")
                 Dim sw As StreamWriter
                 ' The FarmingStudio21 folder under Documents must already exist, because
                 ' StreamWriter does not create missing directories.
-                sw = New StreamWriter(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\FarmingStudio21\" & "feedback_" & Nowi & ".txt")
+                sw = New StreamWriter(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\FarmingStudio21\" & "feedback_" & NowForFileName & ".txt")
                 sw.Write(My.Settings.usrname & vbNewLine & "Feedback: " & MetroTextbox65.Text & vbNewLine & vbNewLine & "Gemeldet am: " & Now)
                 sw.Close()
 
@@ -376,14 +376,14 @@ Partial Public Class Form1
 
                 ' UploadFile blocks this handler until the server answers. If it throws, the empty
                 ' Catch skips the delete below and the feedback file stays in Documents.
-                Dim result As Byte() = client.UploadFile(My.Settings.FeedbackServer & "FarmingStudio20/bug/report.php", "POST", My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\FarmingStudio21\" & "feedback_" & Nowi & ".txt")
+                Dim result As Byte() = client.UploadFile(My.Settings.FeedbackServer & "FarmingStudio20/bug/report.php", "POST", My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\FarmingStudio21\" & "feedback_" & NowForFileName & ".txt")
 
                 Dim responseAsString = System.Text.Encoding.UTF8.GetString(result, 0, result.Length)
 
 
                 ' The file is deleted only after a successful upload, and the thank-you alert is
                 ' shown only then.
-                File.Delete(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\FarmingStudio21\" & "feedback_" & Nowi & ".txt")
+                File.Delete(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\FarmingStudio21\" & "feedback_" & NowForFileName & ".txt")
                 MetroAlert1.DefaultText = LogFixSendLog.ThxForSendLog
                 MetroAlert1.Show()
             Else

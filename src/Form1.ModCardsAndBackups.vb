@@ -560,16 +560,16 @@ Re:
                 End Try
             End If
 
-            Nowi = Now
+            NowForFileName = Now
             ' Colons are not allowed in Windows file names; dots, colons and slashes in the date
             ' text become underscores, so names differ per second.
-            Nowi = Nowi.Replace(".", "_")
-            Nowi = Nowi.Replace(":", "_")
-            Nowi = Nowi.Replace("/", "_")
+            NowForFileName = NowForFileName.Replace(".", "_")
+            NowForFileName = NowForFileName.Replace(":", "_")
+            NowForFileName = NowForFileName.Replace("/", "_")
             Using zip As ZipFile = New ZipFile()
                 ' Reads the savegame from My.Settings.mods, while the zip is written under Bpath.
                 zip.AddDirectory(My.Settings.mods & "\" & "savegame1")
-                zip.Save(Bpath & "\" & "savegame1" & "\" & "savegame1_" & Nowi & ".zip")
+                zip.Save(Bpath & "\" & "savegame1" & "\" & "savegame1_" & NowForFileName & ".zip")
 
             End Using
 
@@ -638,13 +638,13 @@ re:
                 End Try
             End If
 
-            Nowi = Now
-            Nowi = Nowi.Replace(".", "_")
-            Nowi = Nowi.Replace(":", "_")
-            Nowi = Nowi.Replace("/", "_")
+            NowForFileName = Now
+            NowForFileName = NowForFileName.Replace(".", "_")
+            NowForFileName = NowForFileName.Replace(":", "_")
+            NowForFileName = NowForFileName.Replace("/", "_")
             Using zip As ZipFile = New ZipFile()
                 zip.AddDirectory(My.Settings.mods & "\" & "savegame2")
-                zip.Save(Bpath & "\" & "savegame2" & "\" & "savegame2_" & Nowi & ".zip")
+                zip.Save(Bpath & "\" & "savegame2" & "\" & "savegame2_" & NowForFileName & ".zip")
 
             End Using
 
@@ -671,13 +671,13 @@ re:
                 End Try
             End If
 
-            Nowi = Now
-            Nowi = Nowi.Replace(".", "_")
-            Nowi = Nowi.Replace(":", "_")
-            Nowi = Nowi.Replace("/", "_")
+            NowForFileName = Now
+            NowForFileName = NowForFileName.Replace(".", "_")
+            NowForFileName = NowForFileName.Replace(":", "_")
+            NowForFileName = NowForFileName.Replace("/", "_")
             Using zip As ZipFile = New ZipFile()
                 zip.AddDirectory(My.Settings.mods & "\" & "savegame3")
-                zip.Save(Bpath & "\" & "savegame3" & "\" & "savegame3_" & Nowi & ".zip")
+                zip.Save(Bpath & "\" & "savegame3" & "\" & "savegame3_" & NowForFileName & ".zip")
 
             End Using
 

@@ -196,11 +196,11 @@ Partial Public Class Form1
                 ' Dots, colons, slashes and spaces from the text form of Now become underscores
                 ' so the stamp can sit in a file name. For example, 18:05:09 becomes 18_05_09.
                 ' Other separators pass through unchanged.
-                Nowi = Now
-                Nowi = Nowi.Replace(".", "_")
-                Nowi = Nowi.Replace(":", "_")
-                Nowi = Nowi.Replace("/", "_")
-                Nowi = Nowi.Replace(" ", "_")
+                NowForFileName = Now
+                NowForFileName = NowForFileName.Replace(".", "_")
+                NowForFileName = NowForFileName.Replace(":", "_")
+                NowForFileName = NowForFileName.Replace("/", "_")
+                NowForFileName = NowForFileName.Replace(" ", "_")
 
                 Using zip As ZipFile = New ZipFile()
                     ' -1 stops DotNetZip from using parallel deflate for any entry size.
@@ -212,7 +212,7 @@ Partial Public Class Form1
 
                     Console.Beep()
 
-                    zip.Save(BackupDir + "BackupSG_" + Nowi + ".zip")
+                    zip.Save(BackupDir + "BackupSG_" + NowForFileName + ".zip")
                 End Using
 
             Catch ex As Exception

@@ -133,7 +133,7 @@ Partial Public Class Form1
     ''' </summary>
     Private DoubleBytes As Double
     Private UpState As String
-    Private Nowi As String
+    Private NowForFileName As String
     Private Datei1 As String
     Private Datei2 As String
     Private DayString As String
