@@ -207,11 +207,11 @@ SetSwitchSfftyright:
                                 ' An empty or missing slot txt throws here and the card gets no
                                 ' picture box; LoadDDSX also runs before the extension check, so
                                 ' if it throws for a PNG icon the picture is dropped too.
-                                Dim tst As String = File.ReadAllLines(ModCheck & rz & "\" & rz & ".txt")(0)
+                                Dim iconLine As String = File.ReadAllLines(ModCheck & rz & "\" & rz & ".txt")(0)
                                 ' Archive paths use forward slashes; they become Windows
                                 ' separators to match the extracted folder layout.
-                                Dim tst2 = tst.Replace("/", "\")
-                                Dim fdsb1 As Bitmap = LoadDDSUI.LoadDDSX(ModCheck & rz & "\" & tst2)
+                                Dim iconPath = iconLine.Replace("/", "\")
+                                Dim ddsIcon As Bitmap = LoadDDSUI.LoadDDSX(ModCheck & rz & "\" & iconPath)
                                 PBI = New PictureBox()
                                 PanelI.Controls.Add(PBI)
                                 With PBI
@@ -220,19 +220,19 @@ SetSwitchSfftyright:
                                     .BackColor = Color.FromArgb(40, 40, 40)
                                     .Width = 160
                                     .BringToFront()
-                                    If tst2.Contains("png") Then
-                                        If File.Exists(ModCheck & rz & "\" & tst2) Then
+                                    If iconPath.Contains("png") Then
+                                        If File.Exists(ModCheck & rz & "\" & iconPath) Then
                                             .SizeMode = PictureBoxSizeMode.StretchImage
-                                            .Load(ModCheck & rz & "\" & tst2)
+                                            .Load(ModCheck & rz & "\" & iconPath)
                                         Else
                                             .SizeMode = PictureBoxSizeMode.CenterImage
                                             .Image = .ErrorImage
                                         End If
-                                    ElseIf tst2.Contains("dds") Then
-                                        If File.Exists(ModCheck & rz & "\" & tst2) Then
+                                    ElseIf iconPath.Contains("dds") Then
+                                        If File.Exists(ModCheck & rz & "\" & iconPath) Then
                                             .SizeMode = PictureBoxSizeMode.StretchImage
 
-                                            .Image = New Bitmap(fdsb1)
+                                            .Image = New Bitmap(ddsIcon)
                                         Else
                                             .SizeMode = PictureBoxSizeMode.CenterImage
                                             .Image = .ErrorImage
