@@ -410,25 +410,25 @@ Partial Public Class Form1
 
     Private Sub MetroComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles MetroComboBox2.SelectedIndexChanged
         Try
-        Dim xml As XDocument = XDocument.Load(Opath + "\" & MetroComboBox2.SelectedItem)
+            Dim xml As XDocument = XDocument.Load(Opath + "\" & MetroComboBox2.SelectedItem)
 
-        For Each element As XElement In xml.Descendants("vehicle") ' elements you need to read ,
-            ' With several storeData elements, the last one read sets the fields.
-            For Each elementD As XElement In element.Descendants("storeData")
+            For Each element As XElement In xml.Descendants("vehicle") ' elements you need to read ,
+                ' With several storeData elements, the last one read sets the fields.
+                For Each elementD As XElement In element.Descendants("storeData")
 
-                Dim xmlPrice As XElement = elementD.Element("price")
-                Dim xmlLife As XElement = elementD.Element("lifetime")
-                Dim xmlCate As XElement = elementD.Element("category")
+                    Dim xmlPrice As XElement = elementD.Element("price")
+                    Dim xmlLife As XElement = elementD.Element("lifetime")
+                    Dim xmlCate As XElement = elementD.Element("category")
 
-                ' CStr on a missing price element gives an empty text. Lifetime and category use
-                ' .Value and so require their elements.
-                MetroTextbox5.Text = CStr(xmlPrice)
-                MetroTextbox8.Text = xmlLife.Value
-                ' The category is selected only if it matches an entry already in MetroComboBox4.
-                MetroComboBox4.SelectedItem = xmlCate.Value
+                    ' CStr on a missing price element gives an empty text. Lifetime and category use
+                    ' .Value and so require their elements.
+                    MetroTextbox5.Text = CStr(xmlPrice)
+                    MetroTextbox8.Text = xmlLife.Value
+                    ' The category is selected only if it matches an entry already in MetroComboBox4.
+                    MetroComboBox4.SelectedItem = xmlCate.Value
 
+                Next
             Next
-        Next
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -181,37 +181,37 @@ Public Class LoadDDSU
                         If InitializeFormatConverter(pConverter, pBFrame, GUID_WICPixelFormat32bppBGRA,
                             WICBitmapDitherType.WICBitmapDitherTypeNone,
                             IntPtr.Zero, 0.0, WICBitmapPaletteType.WICBitmapPaletteTypeMedianCut) = S_OK Then
-                        ' The converter output cannot be locked, so it is copied into a bitmap
-                        ' that can be; CacheOnLoad decodes every pixel now, before the lock is
-                        ' taken.
-                        If CreateBitmapFromSource(pIFactory, pConverter, WICBitmapCreateCacheOption.WICBitmapCacheOnLoad, pIBitmap) = S_OK Then
-                            If GetSize(pIBitmap, iWidth, iHeight) = S_OK Then
-                                rect.X = 0
-                                rect.Y = 0
-                                rect.Width = iWidth
-                                rect.Height = iHeight
-                                If WicLockBits(pIBitmap, rect, WICBitmapLockFlags.WICBitmapLockRead, pILock) = S_OK Then
-                                    ' The value written to rowPitch is the byte size of the whole
-                                    ' locked buffer, not of one row. For 256 x 256 pixels at 4
-                                    ' bytes each it is 262144.
-                                    If GetDataPointer(pILock, rowPitch, pData) = S_OK Then
-                                        Dim data(rowPitch - 1) As Byte
-                                        Marshal.Copy(pData, data, 0, rowPitch)
-                                        ' GDI+ stores Format32bppArgb pixels in memory as B, G, R,
-                                        ' A bytes, the same order as WIC BGRA, so the bytes copy
-                                        ' across without swapping channels.
-                                        bitmap1 = New Bitmap(iWidth, iHeight, PixelFormat.Format32bppArgb)
-                                        Dim bdata As BitmapData = bitmap1.LockBits(New Rectangle(0, 0, iWidth, iHeight), ImageLockMode.WriteOnly, bitmap1.PixelFormat)
-                                        Marshal.Copy(data, 0, bdata.Scan0, rowPitch)
-                                        ' UnlockBits commits the written pixels; the bitmap cannot
-                                        ' be drawn while it is still locked.
-                                        bitmap1.UnlockBits(bdata)
+                            ' The converter output cannot be locked, so it is copied into a bitmap
+                            ' that can be; CacheOnLoad decodes every pixel now, before the lock is
+                            ' taken.
+                            If CreateBitmapFromSource(pIFactory, pConverter, WICBitmapCreateCacheOption.WICBitmapCacheOnLoad, pIBitmap) = S_OK Then
+                                If GetSize(pIBitmap, iWidth, iHeight) = S_OK Then
+                                    rect.X = 0
+                                    rect.Y = 0
+                                    rect.Width = iWidth
+                                    rect.Height = iHeight
+                                    If WicLockBits(pIBitmap, rect, WICBitmapLockFlags.WICBitmapLockRead, pILock) = S_OK Then
+                                        ' The value written to rowPitch is the byte size of the whole
+                                        ' locked buffer, not of one row. For 256 x 256 pixels at 4
+                                        ' bytes each it is 262144.
+                                        If GetDataPointer(pILock, rowPitch, pData) = S_OK Then
+                                            Dim data(rowPitch - 1) As Byte
+                                            Marshal.Copy(pData, data, 0, rowPitch)
+                                            ' GDI+ stores Format32bppArgb pixels in memory as B, G, R,
+                                            ' A bytes, the same order as WIC BGRA, so the bytes copy
+                                            ' across without swapping channels.
+                                            bitmap1 = New Bitmap(iWidth, iHeight, PixelFormat.Format32bppArgb)
+                                            Dim bdata As BitmapData = bitmap1.LockBits(New Rectangle(0, 0, iWidth, iHeight), ImageLockMode.WriteOnly, bitmap1.PixelFormat)
+                                            Marshal.Copy(data, 0, bdata.Scan0, rowPitch)
+                                            ' UnlockBits commits the written pixels; the bitmap cannot
+                                            ' be drawn while it is still locked.
+                                            bitmap1.UnlockBits(bdata)
+                                        End If
+                                        Marshal.Release(pILock)
                                     End If
-                                    Marshal.Release(pILock)
                                 End If
+                                Marshal.Release(pIBitmap)
                             End If
-                            Marshal.Release(pIBitmap)
-                        End If
                         End If
                         Marshal.Release(pConverter)
                     End If
