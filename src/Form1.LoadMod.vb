@@ -204,8 +204,10 @@ Partial Public Class Form1
                             For Each xe As XElement In xml.Descendants("title")
                                 Dim Name As XElement = xe.Element("en")
                                 If Name.Value = "" Then
-                                    MetroTextbox6.Enabled = False
-                                    MetroTextbox6.Watermark = "Keine Daten"
+                                    Me.BeginInvoke(Sub()
+                                                       MetroTextbox6.Enabled = False
+                                                       MetroTextbox6.Watermark = "Keine Daten"
+                                                   End Sub)
                                 Else
                                     NameS = Name.Value
                                     Me.BeginInvoke(Sub()
@@ -220,8 +222,10 @@ Partial Public Class Form1
                             For Each xe As XElement In xml.Descendants("title")
                                 Dim Name As XElement = xe.Element("de")
                                 If Name.Value = "" Then
-                                    MetroTextbox1.Enabled = False
-                                    MetroTextbox1.Watermark = "Keine Daten"
+                                    Me.BeginInvoke(Sub()
+                                                       MetroTextbox1.Enabled = False
+                                                       MetroTextbox1.Watermark = "Keine Daten"
+                                                   End Sub)
                                 Else
                                     NameS = Name.Value
                                     Me.BeginInvoke(Sub()
@@ -236,8 +240,10 @@ Partial Public Class Form1
                             For Each xe As XElement In xml.Descendants("title")
                                 Dim Name As XElement = xe.Element("fr")
                                 If Name.Value = "" Then
-                                    MetroTextbox4.Enabled = False
-                                    MetroTextbox4.Watermark = "Keine Daten"
+                                    Me.BeginInvoke(Sub()
+                                                       MetroTextbox4.Enabled = False
+                                                       MetroTextbox4.Watermark = "Keine Daten"
+                                                   End Sub)
                                 Else
                                     NameS = Name.Value
                                     Me.BeginInvoke(Sub()
@@ -258,10 +264,9 @@ Partial Public Class Form1
                                 If Icon.Value.Contains("png") Then
                                     If File.Exists(Opath & "\" & Icon.Value) Then
                                         Me.BeginInvoke(Sub()
-                                                           ' Image.FromFile keeps the icon file open while the
-                                                           ' image is alive, which affects deleting Opath on
-                                                           ' the next load.
-                                                           PictureBox17.Image = Image.FromFile(Opath & "\" & Icon.Value)
+                                                           ' Read into memory, so the icon file stays free for
+                                                           ' deleting Opath on the next load.
+                                                           PictureBox19.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(Opath & "\" & Icon.Value)))
                                                        End Sub)
                                     Else
                                         'Ohne Icon
@@ -281,27 +286,28 @@ Partial Public Class Form1
                             'Version
                             For Each xe As XElement In xml.Descendants("modDesc")
                                 Dim multiplayer As XElement = xe
-                                Dim version As XAttribute = multiplayer.Attribute("descVersion")
+                                ' Read here, so a missing descVersion lands in the Catch below.
+                                Dim version As String = multiplayer.Attribute("descVersion").Value
                                 Me.BeginInvoke(Sub()
-                                                   MetroTextbox7.Text = version.Value
+                                                   MetroTextbox7.Text = version
                                                End Sub)
                             Next
                         Catch ex As Exception
                             Me.BeginInvoke(Sub()
                                                MetroTextbox7.Watermark = "Keine Daten"
+                                               MetroTextbox7.Enabled = False
                                            End Sub)
-                            MetroTextbox7.Enabled = False
                         End Try
                         Try
                             'Multiplayer
                             For Each xe As XElement In xml.Descendants("modDesc")
                                 Dim desc As XElement = xe
                                 Dim multiplayer As XElement = desc.Element("multiplayer")
-                                Dim Supported As XAttribute = multiplayer.Attribute("supported")
+                                Dim Supported As String = multiplayer.Attribute("supported").Value
                                 Me.BeginInvoke(Sub()
                                                    ' Only the exact lowercase text "true" checks the
                                                    ' box.
-                                                   If Supported.Value = "true" Then
+                                                   If Supported = "true" Then
                                                        MetroChecker3.Checked = True
                                                    Else
                                                        MetroChecker3.Checked = False
@@ -309,7 +315,9 @@ Partial Public Class Form1
                                                End Sub)
                             Next
                         Catch ex As Exception
-                            MetroChecker3.Enabled = False
+                            Me.BeginInvoke(Sub()
+                                               MetroChecker3.Enabled = False
+                                           End Sub)
                         End Try
                     Catch ex As Exception
                     End Try
@@ -356,11 +364,13 @@ Partial Public Class Form1
                 Catch ex As Exception
                 End Try
                 ' PictureBox19 is shown exactly when it holds an image.
-                If Not PictureBox19.Image Is Nothing Then
-                    PictureBox19.Visible = True
-                ElseIf PictureBox19.Image Is Nothing Then
-                    PictureBox19.Visible = False
-                End If
+                Me.BeginInvoke(Sub()
+                                   If Not PictureBox19.Image Is Nothing Then
+                                       PictureBox19.Visible = True
+                                   ElseIf PictureBox19.Image Is Nothing Then
+                                       PictureBox19.Visible = False
+                                   End If
+                               End Sub)
             ElseIf ModType = 1 Then
                 'Not Support
                 MsgBox("Diese Funktion wird noch nicht Unterstützt..." & vbNewLine & "Versuche es Später noch einmal.")
@@ -368,8 +378,17 @@ Partial Public Class Form1
                 Application.Restart()
             End If
         Catch ex As Exception
-            ' The "_ID4" suffix marks errors caught by this outer handler.
+            ' The "_ID4" suffix marks errors caught by this outer handler. The list and button come
+            ' back, as when the folder cannot be cleared.
             MsgBox(ex.Message & "_ID4")
+            ModIsLoaded = False
+            Me.BeginInvoke(Sub()
+                               ListView1.Visible = True
+                               Button18.Visible = True
+                               Button18.Enabled = True
+                               PictureBox17.Visible = False
+                               Label69.Text = ""
+                           End Sub)
         End Try
     End Sub
 

@@ -101,6 +101,44 @@ Public Class ModTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub AModLackingDescriptionPartsStillLoadsAndABrokenOneLeavesTheListUsable()
+        ' No descVersion, a multiplayer element without supported, and a png icon.
+        Dim bare = App.Mods & "/FS19_Bare.zip"
+        Using zip = ZipFile.Read(App.Mods & "/FS19_Tractor.zip")
+            zip.UpdateEntry("modDesc.xml", "<modDesc><author>Bare</author><version>1.0</version><title><en>Bare</en></title><iconFilename>icon.png</iconFilename><multiplayer/><storeItems><storeItem xmlFilename=""xml/vehicle.xml""/></storeItems></modDesc>")
+            Dim icon As New MemoryStream()
+            Dim picture As New Bitmap(4, 4)
+            picture.Save(icon, Imaging.ImageFormat.Png)
+            zip.AddEntry("icon.png", icon.ToArray())
+            zip.Save(bare)
+        End Using
+        ' An archive without a modDesc.xml.
+        Dim broken = App.Mods & "/FS19_Broken.zip"
+        Using zip As New ZipFile()
+            zip.AddEntry("readme.txt", "kein Mod")
+            zip.Save(broken)
+        End Using
+        Try
+            Dim spinner = App.UI(Function() App.Main.PictureBox17.Image)
+            LoadFromList("FS19_Bare.zip")
+            App.WaitFor(Function() App.UI(Function() App.Main.Button18.Enabled))
+            Assert.Equal({"Bare", "Keine Daten"}, App.UI(Function() {App.Main.MetroTextbox3.Text, App.Main.MetroTextbox7.Watermark}))
+            Assert.False(App.UI(Function() App.Main.MetroChecker3.Enabled))
+            ' The icon shows beside the mod's data, and the loading picture stays as it was.
+            Assert.True(App.UI(Function() App.Main.PictureBox19.Visible AndAlso App.Main.PictureBox19.Image IsNot Nothing))
+            Assert.Same(spinner, App.UI(Function() App.Main.PictureBox17.Image))
+            App.FromHome(Function(f) f.Button19)
+            App.Post(Sub() App.Main.ListView1.Items.Cast(Of ListViewItem).Single(Function(i) i.Text = "FS19_Broken.zip").Selected = True)
+            Assert.Contains("modDesc.xml", App.Answer(DialogResult.OK, 40))
+            App.WaitFor(Function() App.UI(Function() App.Main.ListView1.Visible AndAlso App.Main.Button18.Enabled AndAlso Not App.Main.PictureBox17.Visible))
+            Assert.False(App.Main.ModIsLoaded)
+        Finally
+            File.Delete(bare)
+            File.Delete(broken)
+        End Try
+    End Sub
+
     Private Function Cards() As Control()
         Return App.UI(Function() App.Main.FlowLayoutPanel1.Controls.Cast(Of Control).ToArray())
     End Function
