@@ -307,17 +307,21 @@ Partial Public Class Form1
     Private Sub Button27_Click(sender As Object, e As EventArgs) Handles Button27.Click
         MetroTabControl1.SelectTab(TabPage5)
         SaveSG()
-        ' SaveSG catches its own errors and returns normally. This text therefore replaces the
-        ' SettingsSave message on both success and failure.
-        MetroAlert1.DefaultText = ItemSave
-        MetroAlert1.Show()
+        ' SaveSG catches its own errors and returns normally, so IsSave tells whether it saved. This
+        ' text then replaces the SettingsSave message.
+        If IsSave Then
+            MetroAlert1.DefaultText = ItemSave
+            MetroAlert1.Show()
+        End If
     End Sub
 
     Private Sub Button28_Click(sender As Object, e As EventArgs) Handles Button28.Click
         MetroTabControl1.SelectTab(TabPage5)
         SaveSG()
-        MetroAlert1.DefaultText = ItemSave
-        MetroAlert1.Show()
+        If IsSave Then
+            MetroAlert1.DefaultText = ItemSave
+            MetroAlert1.Show()
+        End If
     End Sub
 
     Private Sub Button31_Click(sender As Object, e As EventArgs) Handles Button31.Click

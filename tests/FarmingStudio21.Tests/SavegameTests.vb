@@ -68,6 +68,16 @@ Public Class SavegameTests
         Assert.Equal({"1"}, App.UI(Function() App.Main.MetroComboBox5.Items.Cast(Of String).ToArray()))
         Assert.Equal({"Zweiter Hof", "SiloPlaceable", "Vehicle"}, App.UI(Function() App.Main.MetroComboBox21.Items.Cast(Of String).ToArray()))
         Assert.Equal("Zweiter Hof", App.UI(Function() App.Main.MetroTextbox43.Text))
+        ' A save that fails is reported as an error only.
+        Dim items = File.ReadAllText(other & "/items.xml")
+        File.Delete(other & "/items.xml")
+        App.Post(Sub()
+                     App.Main.Button29.PerformClick()
+                     App.Main.Button27.PerformClick()
+                 End Sub)
+        Assert.Contains("items.xml", App.Answer(DialogResult.OK))
+        Assert.NotEqual(App.Main.ItemSave, App.Alert())
+        File.WriteAllText(other & "/items.xml", items)
         App.UI(Sub() App.Main.Button25.PerformClick())
         Assert.Contains("name=""Zweiter Hof""", File.ReadAllText(other & "/farms.xml"))
     End Sub
