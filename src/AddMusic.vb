@@ -16,16 +16,13 @@ Public Class AddMusic
                 Radio.settings.volume = 0
             Else
                 Dim xdoc As XDocument = XDocument.Load(My.Settings.mods & "\music\streamingInternetRadios.xml")
-                ' A new entry is added only under a list that already holds at least one entry; an
-                ' empty list gets nothing, yet the file is still saved.
+                ' The new entry is added to the list also when it holds no entry yet.
                 For Each root As XElement In xdoc.Descendants("streamingInternetRadios")
                     Dim parent As XElement = root.Element("streamingInternetRadio")
-                    If parent IsNot Nothing Then
-                        Dim newElement As New XElement("streamingInternetRadio")
-                        newElement.Add(New XAttribute("href", MetroTextbox1.Text))
-                        root.Add(newElement)
-                        parent.Attribute("href")
-                    End If
+                    Dim newElement As New XElement("streamingInternetRadio")
+                    newElement.Add(New XAttribute("href", MetroTextbox1.Text))
+                    root.Add(newElement)
+                    parent?.Attribute("href")
                 Next
                 xdoc.Save(My.Settings.mods & "\music\streamingInternetRadios.xml")
                 Form1.Sleep(2000)
@@ -70,12 +67,10 @@ Public Class AddMusic
                     Dim xdoc As XDocument = XDocument.Load(My.Settings.mods & "\music\streamingInternetRadios.xml")
                     For Each root As XElement In xdoc.Descendants("streamingInternetRadios")
                         Dim parent As XElement = root.Element("streamingInternetRadio")
-                        If parent IsNot Nothing Then
-                            Dim newElement As New XElement("streamingInternetRadio")
-                            newElement.Add(New XAttribute("href", MetroTextbox1.Text))
-                            root.Add(newElement)
-                            parent.Attribute("href")
-                        End If
+                        Dim newElement As New XElement("streamingInternetRadio")
+                        newElement.Add(New XAttribute("href", MetroTextbox1.Text))
+                        root.Add(newElement)
+                        parent?.Attribute("href")
                     Next
                     xdoc.Save(My.Settings.mods & "\music\streamingInternetRadios.xml")
                     Form1.Sleep(2000)

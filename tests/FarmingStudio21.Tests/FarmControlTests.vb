@@ -76,6 +76,17 @@ Public Class FarmControlTests
         Next
         Assert.DoesNotContain(dead, File.ReadAllText(radios))
         Assert.Equal(live, App.UI(Function() App.Main.ListView7.Items(1).Text))
+        ' A stream added untested to a list without entries is kept too.
+        File.WriteAllText(radios, "<?xml version=""1.0"" encoding=""utf-8""?><streamingInternetRadios/>")
+        App.UI(Sub() App.Main.Button94.PerformClick())
+        Dim first = App.Open(Of AddMusic)()
+        App.UI(Sub()
+                   first.MetroTextbox1.Text = live
+                   first.MetroChecker1.Checked = False
+                   first.Button85.PerformClick()
+               End Sub)
+        Assert.Contains(live, File.ReadAllText(radios))
+        Assert.Equal(1, App.UI(Function() App.Main.ListView7.Items.Count))
     End Sub
 
     <Fact>
