@@ -46,6 +46,8 @@ Partial Public Class Form1
         End Try
     End Sub
     Sub UpdateTimerHandler()
+        ' The timer runs this on a thread of its own, so the requests wait there and the controls are
+        ' set on the UI thread.
         If NetworkInterface.GetIsNetworkAvailable Then
 
 
@@ -55,30 +57,48 @@ Partial Public Class Form1
                 ' the label reads "2/3" after news2. If News holds any other value, nothing is
                 ' fetched and the label repeats the current ANews.
                 If News = 1 Then
-                    RichTextBox2.Text = (SendLink(My.Settings.UpdateServer & "FarmingStudio20/news1.vsr"))
+                    Dim newsText As String = SendLink(My.Settings.UpdateServer & "FarmingStudio20/news1.vsr")
+                    Me.BeginInvoke(Sub()
+                                       RichTextBox2.Text = newsText
+                                   End Sub)
                     News = 2
                     ANews = 1
                 ElseIf News = 2 Then
-                    RichTextBox2.Text = (SendLink(My.Settings.UpdateServer & "FarmingStudio20/news2.vsr"))
+                    Dim newsText As String = SendLink(My.Settings.UpdateServer & "FarmingStudio20/news2.vsr")
+                    Me.BeginInvoke(Sub()
+                                       RichTextBox2.Text = newsText
+                                   End Sub)
                     News = 3
                     ANews = 2
                 ElseIf News = 3 Then
-                    RichTextBox2.Text = (SendLink(My.Settings.UpdateServer & "FarmingStudio20/news3.vsr"))
+                    Dim newsText As String = SendLink(My.Settings.UpdateServer & "FarmingStudio20/news3.vsr")
+                    Me.BeginInvoke(Sub()
+                                       RichTextBox2.Text = newsText
+                                   End Sub)
                     News = 1
                     ANews = 3
                 End If
-                Label143.Text = ANews & "/3"
+                Me.BeginInvoke(Sub()
+                                   Label143.Text = ANews & "/3"
+                               End Sub)
             Catch ex As Exception
-                Label143.Text = "GET Data..."
-                RichTextBox2.Text = "Fehler beim Abrufen der Daten..."
+                Me.BeginInvoke(Sub()
+                                   Label143.Text = "GET Data..."
+                                   RichTextBox2.Text = "Fehler beim Abrufen der Daten..."
+                               End Sub)
             End Try
             '==================================================
 
             ' Spenden =========================
             Try
-                RichTextBox1.Text = SendLink(My.Settings.UpdateServer & "FarmingStudio20/spenden.vsr")
+                Dim donors As String = SendLink(My.Settings.UpdateServer & "FarmingStudio20/spenden.vsr")
+                Me.BeginInvoke(Sub()
+                                   RichTextBox1.Text = donors
+                               End Sub)
             Catch ov As Exception
-                RichTextBox1.Text = "Fehler beim Abrufen der Daten..."
+                Me.BeginInvoke(Sub()
+                                   RichTextBox1.Text = "Fehler beim Abrufen der Daten..."
+                               End Sub)
             End Try
             '==================================================
 
@@ -88,18 +108,26 @@ Partial Public Class Form1
                 ' again, so one status can take up to three requests; any other reply leaves the
                 ' label as it was.
                 If SendLink(My.Settings.UpdateServer & "FarmingStudio20/serverstate.vsr") = "1" Then
-                    Label5.BackColor = FromArgb(92, 184, 92)
-                    Label5.Text = "Operational"
+                    Me.BeginInvoke(Sub()
+                                       Label5.BackColor = FromArgb(92, 184, 92)
+                                       Label5.Text = "Operational"
+                                   End Sub)
                 ElseIf SendLink(My.Settings.UpdateServer & "FarmingStudio20/serverstate.vsr") = "2" Then
-                    Label5.BackColor = DarkOrange
-                    Label5.Text = "Maintenance"
+                    Me.BeginInvoke(Sub()
+                                       Label5.BackColor = DarkOrange
+                                       Label5.Text = "Maintenance"
+                                   End Sub)
                 ElseIf SendLink(My.Settings.UpdateServer & "FarmingStudio20/serverstate.vsr") = "3" Then
-                    Label5.BackColor = IndianRed
-                    Label5.Text = "Not Operational"
+                    Me.BeginInvoke(Sub()
+                                       Label5.BackColor = IndianRed
+                                       Label5.Text = "Not Operational"
+                                   End Sub)
                 End If
             Catch oi As Exception
-                Label5.BackColor = IndianRed
-                Label5.Text = "Not Operational"
+                Me.BeginInvoke(Sub()
+                                   Label5.BackColor = IndianRed
+                                   Label5.Text = "Not Operational"
+                               End Sub)
             End Try
             '=====================================================
 
@@ -107,46 +135,64 @@ Partial Public Class Form1
             '   DownloadState
             Try
                 If SendLink(My.Settings.UpdateServer & "FarmingStudio20/systemstate.vsr") = "1" Then
-                    Label6.BackColor = FromArgb(92, 184, 92)
-                    Label6.Text = "Operational"
+                    Me.BeginInvoke(Sub()
+                                       Label6.BackColor = FromArgb(92, 184, 92)
+                                       Label6.Text = "Operational"
+                                   End Sub)
                 ElseIf SendLink(My.Settings.UpdateServer & "FarmingStudio20/systemstate.vsr") = "2" Then
-                    Label6.BackColor = DarkOrange
-                    Label6.Text = "Maintenance"
+                    Me.BeginInvoke(Sub()
+                                       Label6.BackColor = DarkOrange
+                                       Label6.Text = "Maintenance"
+                                   End Sub)
                 ElseIf SendLink(My.Settings.UpdateServer & "FarmingStudio20/systemstate.vsr") = "3" Then
-                    Label6.BackColor = IndianRed
-                    Label6.Text = "Not Operational"
+                    Me.BeginInvoke(Sub()
+                                       Label6.BackColor = IndianRed
+                                       Label6.Text = "Not Operational"
+                                   End Sub)
                 End If
             Catch zz As Exception
-                Label6.BackColor = IndianRed
-                Label6.Text = "Not Operational"
+                Me.BeginInvoke(Sub()
+                                   Label6.BackColor = IndianRed
+                                   Label6.Text = "Not Operational"
+                               End Sub)
             End Try
 
             '   APIState
             Try
                 If SendLink(My.Settings.UpdateServer & "FarmingStudio20/protokolstate.vsr") = "1" Then
-                    Label8.BackColor = FromArgb(92, 184, 92)
-                    Label8.Text = "Operational"
+                    Me.BeginInvoke(Sub()
+                                       Label8.BackColor = FromArgb(92, 184, 92)
+                                       Label8.Text = "Operational"
+                                   End Sub)
                 ElseIf SendLink(My.Settings.UpdateServer & "FarmingStudio20/protokolstate.vsr") = "2" Then
-                    Label8.BackColor = DarkOrange
-                    Label8.Text = "Maintenance"
+                    Me.BeginInvoke(Sub()
+                                       Label8.BackColor = DarkOrange
+                                       Label8.Text = "Maintenance"
+                                   End Sub)
                 ElseIf SendLink(My.Settings.UpdateServer & "FarmingStudio20/protokolstate.vsr") = "3" Then
-                    Label8.BackColor = IndianRed
-                    Label8.Text = "Not Operational"
+                    Me.BeginInvoke(Sub()
+                                       Label8.BackColor = IndianRed
+                                       Label8.Text = "Not Operational"
+                                   End Sub)
                 End If
             Catch o As Exception
-                Label8.BackColor = IndianRed
-                Label8.Text = "Not Operational"
+                Me.BeginInvoke(Sub()
+                                   Label8.BackColor = IndianRed
+                                   Label8.Text = "Not Operational"
+                               End Sub)
             End Try
         Else
-            Label8.BackColor = Gray
-            Label8.Text = "OFFLINE"
-            Label6.BackColor = Gray
-            Label6.Text = "OFFLINE"
-            Label5.BackColor = Gray
-            Label5.Text = "OFFLINE"
-            RichTextBox1.Text = "OFFLINE"
-            Label143.Text = ""
-            RichTextBox2.Text = "OFFLINE"
+            Me.BeginInvoke(Sub()
+                               Label8.BackColor = Gray
+                               Label8.Text = "OFFLINE"
+                               Label6.BackColor = Gray
+                               Label6.Text = "OFFLINE"
+                               Label5.BackColor = Gray
+                               Label5.Text = "OFFLINE"
+                               RichTextBox1.Text = "OFFLINE"
+                               Label143.Text = ""
+                               RichTextBox2.Text = "OFFLINE"
+                           End Sub)
         End If
 
     End Sub
