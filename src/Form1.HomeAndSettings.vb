@@ -46,8 +46,8 @@ Partial Public Class Form1
         End Try
     End Sub
     Sub UpdateTimerHandler()
-        ' The timer runs this on a thread of its own, so the requests wait there and the controls are
-        ' set on the UI thread.
+        ' The timer runs this on a thread of its own (Form1_Load on the UI thread), so the requests wait
+        ' there and the controls are set on the UI thread.
         If NetworkInterface.GetIsNetworkAvailable Then
 
 

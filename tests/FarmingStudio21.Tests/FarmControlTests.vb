@@ -59,14 +59,19 @@ Public Class FarmControlTests
         Assert.Equal(1, App.UI(Function() App.Main.ListView7.Items.Count))
         Dim dead = "http://127.0.0.1:9/dead.mp3"
         Dim live = App.ServerUrl & "FarmingStudio20/news1.vsr"
+        ' Opens AddMusic from the stream page and adds url, tested or not.
+        Dim addStream = Function(url As String, tested As Boolean)
+                            App.UI(Sub() App.Main.Button94.PerformClick())
+                            Dim form = App.Open(Of AddMusic)()
+                            App.UI(Sub()
+                                       form.MetroTextbox1.Text = url
+                                       form.MetroChecker1.Checked = tested
+                                       form.Button85.PerformClick()
+                                   End Sub)
+                            Return form
+                        End Function
         For Each url In {dead, live}
-            App.UI(Sub() App.Main.Button94.PerformClick())
-            Dim add = App.Open(Of AddMusic)()
-            App.UI(Sub()
-                       add.MetroTextbox1.Text = url
-                       add.MetroChecker1.Checked = True
-                       add.Button85.PerformClick()
-                   End Sub)
+            Dim add = addStream(url, True)
             If url = dead Then
                 App.WaitFor(Function() App.Alert() = "Der Stream Funktioniert nicht...", 30)
                 App.UI(Sub() add.Close())
@@ -78,13 +83,7 @@ Public Class FarmControlTests
         Assert.Equal(live, App.UI(Function() App.Main.ListView7.Items(1).Text))
         ' A stream added untested to a list without entries is kept too.
         File.WriteAllText(radios, "<?xml version=""1.0"" encoding=""utf-8""?><streamingInternetRadios/>")
-        App.UI(Sub() App.Main.Button94.PerformClick())
-        Dim first = App.Open(Of AddMusic)()
-        App.UI(Sub()
-                   first.MetroTextbox1.Text = live
-                   first.MetroChecker1.Checked = False
-                   first.Button85.PerformClick()
-               End Sub)
+        addStream(live, False)
         Assert.Contains(live, File.ReadAllText(radios))
         Assert.Equal(1, App.UI(Function() App.Main.ListView7.Items.Count))
     End Sub
